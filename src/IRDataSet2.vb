@@ -1,0 +1,2 @@
+Partial Class IRDataSet2
+End Class

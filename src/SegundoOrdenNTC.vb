@@ -1,0 +1,4 @@
+Partial Public Class SegundoOrdenNTC
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmCompresionAISC
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmCompresionNTC
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmDatosIRFlexoCompresion
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmDatosIRTension
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmFlexionAISC
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmFlexionNTC
+    Inherits System.Windows.Forms.Form
+
+End Class
