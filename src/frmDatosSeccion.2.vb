@@ -266,5 +266,5 @@ Partial Public Class frmDatosSeccion
     End Sub
 
 
-    Private WithEvents N2
+    Private WithEvents N2 As Form
 End Class
