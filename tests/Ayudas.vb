@@ -33,6 +33,13 @@ Module Ayudas
         item.PerformClick()
     End Sub
 
+    ''' <summary>Clicks a cell of the grid's row, as the user picks a section.</summary>
+    Sub ClicRenglon(ByVal grid As DataGridView, ByVal renglon As Integer)
+        grid.CurrentCell = grid.Rows(renglon).Cells(1)
+        grid.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(grid, {New DataGridViewCellEventArgs(1, renglon)})
+    End Sub
+
     ''' <summary>The newest open form of the type.</summary>
     Function Abierta(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).Last()
