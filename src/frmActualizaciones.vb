@@ -1,6 +1,7 @@
 Public Class frmActualizaciones
+    Inherits frmInformacion
 
-    Private Sub btnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCerrar.Click
-        Me.Close()
+    Public Sub New()
+        MyBase.New("Actualizaciones", "Las nuevas versiones de la guía se publican en la página de los desarrolladores, www.desarrollador.example. Descarga la más reciente e instálala en lugar de la anterior.")
     End Sub
 End Class

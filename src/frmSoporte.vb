@@ -1,6 +1,7 @@
 Public Class frmSoporte
+    Inherits frmInformacion
 
-    Private Sub btnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCerrar.Click
-        Me.Close()
+    Public Sub New()
+        MyBase.New("Soporte", "Para dudas, comentarios o errores encontrados en la guía, escribe a los desarrolladores por medio de su página, www.desarrollador.example.")
     End Sub
 End Class

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmActualizaciones
+Partial Class frmInformacion
     Inherits System.Windows.Forms.Form
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
@@ -32,7 +32,6 @@ Partial Class frmActualizaciones
         Me.lblTitulo.Name = "lblTitulo"
         Me.lblTitulo.Size = New System.Drawing.Size(460, 30)
         Me.lblTitulo.TabIndex = 0
-        Me.lblTitulo.Text = "Actualizaciones"
         '
         'lblTexto
         '
@@ -41,7 +40,6 @@ Partial Class frmActualizaciones
         Me.lblTexto.Name = "lblTexto"
         Me.lblTexto.Size = New System.Drawing.Size(460, 110)
         Me.lblTexto.TabIndex = 1
-        Me.lblTexto.Text = "Las nuevas versiones de la guía se publican en la página de los desarrolladores, www.desarrollador.example. Descarga la más reciente e instálala en lugar de la anterior."
         '
         'btnCerrar
         '
@@ -51,7 +49,7 @@ Partial Class frmActualizaciones
         Me.btnCerrar.TabIndex = 2
         Me.btnCerrar.Text = "Cerrar"
         '
-        'frmActualizaciones
+        'frmInformacion
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -60,8 +58,7 @@ Partial Class frmActualizaciones
         Me.Controls.Add(Me.btnCerrar)
         Me.Controls.Add(Me.lblTexto)
         Me.Controls.Add(Me.lblTitulo)
-        Me.Name = "frmActualizaciones"
-        Me.Text = "Actualizaciones"
+        Me.Name = "frmInformacion"
         Me.ResumeLayout(False)
 
     End Sub
