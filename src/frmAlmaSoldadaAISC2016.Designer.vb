@@ -237,7 +237,7 @@ Partial Class frmAlmaSoldadaAISC2016
         Me.lblcmRu.Name = "lblcmRu"
         Me.lblcmRu.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRu.TabIndex = 658
-        Me.lblcmRu.Text = "kg"
+        Me.lblcmRu.Text = "Ton"
         Me.lblcmRu.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRu.Visible = False
         '
@@ -303,7 +303,7 @@ Partial Class frmAlmaSoldadaAISC2016
         Me.lblcmRt.Name = "lblcmRt"
         Me.lblcmRt.Size = New System.Drawing.Size(30, 21)
         Me.lblcmRt.TabIndex = 653
-        Me.lblcmRt.Text = "kg"
+        Me.lblcmRt.Text = "Ton"
         Me.lblcmRt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRt.Visible = False
         '
@@ -386,7 +386,7 @@ Partial Class frmAlmaSoldadaAISC2016
         Me.lblcmRy.Name = "lblcmRy"
         Me.lblcmRy.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRy.TabIndex = 647
-        Me.lblcmRy.Text = "kg"
+        Me.lblcmRy.Text = "Ton"
         Me.lblcmRy.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRy.Visible = False
         '

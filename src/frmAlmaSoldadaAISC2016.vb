@@ -113,9 +113,9 @@ Public Class frmAlmaSoldadaAISC2016
                 lblcmRu.Visible = True
                 lblcmRuInt.Visible = True
                 ' The values shown in kg are divided by 1000 here. The kN box beside each one
-                ' applies the same 0.09806 factor as the stress conversion.
+                ' also applies the 9.806 factor from kg to kN.
                 txtRu.Text = Format(RtFractura / 1000, "#,##0.00")
-                txtRuInt.Text = Format((RtFractura * 0.09806) / 1000, "#,##0.00")
+                txtRuInt.Text = Format((RtFractura * 9.806) / 1000, "#,##0.00")
                 Paso = 9
 
             Case 9
@@ -126,7 +126,7 @@ Public Class frmAlmaSoldadaAISC2016
                 lblcmRyInt.Visible = True
                 txtRyInt.Visible = True
                 txtRy.Text = Format(RtFluencia / 1000, "#,##0.00")
-                txtRyInt.Text = Format((RtFluencia * 0.09806) / 1000, "#,##0.00")
+                txtRyInt.Text = Format((RtFluencia * 9.806) / 1000, "#,##0.00")
                 Paso = 10
 
             Case 10
@@ -137,7 +137,7 @@ Public Class frmAlmaSoldadaAISC2016
                 lblcmRtInt.Visible = True
                 txtRtInt.Visible = True
                 txtRt.Text = Format(Rtension / 1000, "#,##0.00")
-                txtRtInt.Text = Format((Rtension * 0.09806) / 1000, "#,##0.00")
+                txtRtInt.Text = Format((Rtension * 9.806) / 1000, "#,##0.00")
                 Paso = 11
             Case 11
                 ' The last step copies yield, fracture and governing strength onto
@@ -149,7 +149,7 @@ Public Class frmAlmaSoldadaAISC2016
                 FormaDatosIRTension.lblcmPRFluencia.Visible = True
                 FormaDatosIRTension.lblcmPRFluenciaInt.Visible = True
                 FormaDatosIRTension.lblPrFluencia.Text = Format(RtFluencia / 1000, "#,##0.00")
-                FormaDatosIRTension.lblPrFluenciaInt.Text = Format((RtFluencia * 0.09806) / 1000, "#,##0.00")
+                FormaDatosIRTension.lblPrFluenciaInt.Text = Format((RtFluencia * 9.806) / 1000, "#,##0.00")
 
                 FormaDatosIRTension.lblResistenciaFractura.Visible = True
                 FormaDatosIRTension.lblRFractura.Visible = True
@@ -158,7 +158,7 @@ Public Class frmAlmaSoldadaAISC2016
                 FormaDatosIRTension.lblcmPrFrac.Visible = True
                 FormaDatosIRTension.lblcmPrFracInt.Visible = True
                 FormaDatosIRTension.lblPrFrac.Text = Format(RtFractura / 1000, "#,##0.00")
-                FormaDatosIRTension.lblPrFracInt.Text = Format((RtFractura * 0.09806) / 1000, "#,##0.00")
+                FormaDatosIRTension.lblPrFracInt.Text = Format((RtFractura * 9.806) / 1000, "#,##0.00")
 
                 FormaDatosIRTension.lblResistenciaMaxima.Visible = True
                 FormaDatosIRTension.lblRmax.Visible = True
@@ -167,7 +167,7 @@ Public Class frmAlmaSoldadaAISC2016
                 FormaDatosIRTension.lblcmPrMax.Visible = True
                 FormaDatosIRTension.lblcmPrMaxInt.Visible = True
                 FormaDatosIRTension.lblPrMax.Text = Format(Rtension / 1000, "#,##0.00")
-                FormaDatosIRTension.lblPrMaxInt.Text = Format((Rtension * 0.09806) / 1000, "#,##0.00")
+                FormaDatosIRTension.lblPrMaxInt.Text = Format((Rtension * 9.806) / 1000, "#,##0.00")
 
                 ' Paso stays at 11. Hiding the button is what ends the walkthrough.
                 btnAdelante.Visible = False

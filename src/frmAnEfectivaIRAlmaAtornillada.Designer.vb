@@ -151,7 +151,7 @@ Partial Class frmAnEfectivaIRAlmaAtornillada
         Me.lblcmRt.Name = "lblcmRt"
         Me.lblcmRt.Size = New System.Drawing.Size(30, 21)
         Me.lblcmRt.TabIndex = 210
-        Me.lblcmRt.Text = "kg"
+        Me.lblcmRt.Text = "Ton"
         Me.lblcmRt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRt.Visible = False
         '
@@ -221,7 +221,7 @@ Partial Class frmAnEfectivaIRAlmaAtornillada
         Me.lblcmRy.Name = "lblcmRy"
         Me.lblcmRy.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRy.TabIndex = 200
-        Me.lblcmRy.Text = "kg"
+        Me.lblcmRy.Text = "Ton"
         Me.lblcmRy.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRy.Visible = False
         '
@@ -1165,7 +1165,7 @@ Partial Class frmAnEfectivaIRAlmaAtornillada
         Me.lblcmRu.Name = "lblcmRu"
         Me.lblcmRu.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRu.TabIndex = 313
-        Me.lblcmRu.Text = "kg"
+        Me.lblcmRu.Text = "Ton"
         Me.lblcmRu.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRu.Visible = False
         '

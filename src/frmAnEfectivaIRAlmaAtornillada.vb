@@ -75,8 +75,8 @@ Public Class frmAnEfectivaIRAlmaAtornillada
                 'Calculando el area neta
                 lblLetrerona.Visible = True
                 txtn.Visible = True
-                ' This is the same nhh shown again in step 10, where it decides how U is taken.
-                txtn.Text = Format(ModuloGuiaEstudiantil.nhh, "#,##0.00")
+                ' The number of holes na that the net area deducts.
+                txtn.Text = Format(ModuloGuiaEstudiantil.naa, "#,##0.00")
                 lbln.Visible = True
                 lblAn.Visible = True
                 pbxAn.Visible = True
@@ -202,9 +202,9 @@ Public Class frmAnEfectivaIRAlmaAtornillada
                 lblcmRuInt.Visible = True
                 lblcmRu.Visible = True
                 ' Both boxes divide the module value by 1000, and the second also applies the
-                ' 0.09806 factor used for Fy and Fu. Steps 13, 14 and 16 follow the same pattern.
+                ' 9.806 factor from kg to kN. Steps 13, 14 and 16 follow the same pattern.
                 txtRu.Text = Format(ModuloGuiaEstudiantil.RtFractura / 1000, "#,##0.00")
-                txtRuInt.Text = Format(ModuloGuiaEstudiantil.RtFractura * 0.09806 / 1000, "#,##0.00")
+                txtRuInt.Text = Format(ModuloGuiaEstudiantil.RtFractura * 9.806 / 1000, "#,##0.00")
                 ModuloGuiaEstudiantil.Paso = 13
                 Exit Select
             Case 13
@@ -216,7 +216,7 @@ Public Class frmAnEfectivaIRAlmaAtornillada
                 lblcmRyInt.Visible = True
                 txtRyInt.Visible = True
                 txtRy.Text = Format(ModuloGuiaEstudiantil.RtFluencia / 1000, "#,##0.00")
-                txtRyInt.Text = Format(ModuloGuiaEstudiantil.RtFluencia * 0.09806 / 1000, "#,##0.00")
+                txtRyInt.Text = Format(ModuloGuiaEstudiantil.RtFluencia * 9.806 / 1000, "#,##0.00")
                 ModuloGuiaEstudiantil.Paso = 14
                 Exit Select
             Case 14
@@ -228,7 +228,7 @@ Public Class frmAnEfectivaIRAlmaAtornillada
                 lblcmRtInt.Visible = True
                 txtRtInt.Visible = True
                 txtRt.Text = Format(ModuloGuiaEstudiantil.Rtension / 1000, "#,##0.00")
-                txtRtInt.Text = Format(ModuloGuiaEstudiantil.Rtension * 0.09806 / 1000, "#,##0.00")
+                txtRtInt.Text = Format(ModuloGuiaEstudiantil.Rtension * 9.806 / 1000, "#,##0.00")
                 ' Jumps straight to 16, the last step.
                 ModuloGuiaEstudiantil.Paso = 16
 
@@ -242,7 +242,7 @@ Public Class frmAnEfectivaIRAlmaAtornillada
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblcmPRFluencia.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblcmPRFluenciaInt.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrFluencia.Text = Format(ModuloGuiaEstudiantil.RtFluencia / 1000, "#,##0.00")
-                ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrFluenciaInt.Text = Format(ModuloGuiaEstudiantil.RtFluencia * 0.09806 / 1000, "#,##0.00")
+                ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrFluenciaInt.Text = Format(ModuloGuiaEstudiantil.RtFluencia * 9.806 / 1000, "#,##0.00")
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblResistenciaFractura.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblRFractura.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrFrac.Visible = True
@@ -250,7 +250,7 @@ Public Class frmAnEfectivaIRAlmaAtornillada
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblcmPrFrac.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblcmPrFracInt.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrFrac.Text = Format(ModuloGuiaEstudiantil.RtFractura / 1000, "#,##0.00")
-                ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrFracInt.Text = Format(ModuloGuiaEstudiantil.RtFractura * 0.09806 / 1000, "#,##0.00")
+                ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrFracInt.Text = Format(ModuloGuiaEstudiantil.RtFractura * 9.806 / 1000, "#,##0.00")
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblResistenciaMaxima.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblRmax.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrMax.Visible = True
@@ -258,7 +258,7 @@ Public Class frmAnEfectivaIRAlmaAtornillada
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblcmPrMax.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblcmPrMaxInt.Visible = True
                 ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrMax.Text = Format(ModuloGuiaEstudiantil.Rtension / 1000, "#,##0.00")
-                ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrMaxInt.Text = Format(ModuloGuiaEstudiantil.Rtension * 0.09806 / 1000, "#,##0.00")
+                ModuloGuiaEstudiantil.FormaDatosIRTension.lblPrMaxInt.Text = Format(ModuloGuiaEstudiantil.Rtension * 9.806 / 1000, "#,##0.00")
 
                 ' Hiding the button is what ends the walk-through. Paso stays at 16, so any
                 ' further click would fill and show FormaDatosIRTension again.

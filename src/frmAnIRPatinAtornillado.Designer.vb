@@ -395,7 +395,7 @@ Partial Class frmAnIRPatinAtornillado
         Me.lblcmRu.Name = "lblcmRu"
         Me.lblcmRu.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRu.TabIndex = 417
-        Me.lblcmRu.Text = "kg"
+        Me.lblcmRu.Text = "Ton"
         Me.lblcmRu.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRu.Visible = False
         '
@@ -1240,7 +1240,7 @@ Partial Class frmAnIRPatinAtornillado
         Me.lblcmRt.Name = "lblcmRt"
         Me.lblcmRt.Size = New System.Drawing.Size(30, 21)
         Me.lblcmRt.TabIndex = 351
-        Me.lblcmRt.Text = "kg"
+        Me.lblcmRt.Text = "Ton"
         Me.lblcmRt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRt.Visible = False
         '
@@ -1323,7 +1323,7 @@ Partial Class frmAnIRPatinAtornillado
         Me.lblcmRy.Name = "lblcmRy"
         Me.lblcmRy.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRy.TabIndex = 345
-        Me.lblcmRy.Text = "kg"
+        Me.lblcmRy.Text = "Ton"
         Me.lblcmRy.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRy.Visible = False
         '

@@ -124,9 +124,8 @@ Public Class frmAnIRPatinAtornillado
                 txt23d.Visible = True
                 ' Example: d = 30 shows 20.00.
                 txt23d.Text = Format((2 * Perfil.d / 3), "#,##0.00")
-                ' The two values are compared with exact equality, so only an exact match shows
-                ' the first branch. Any other ratio, larger or smaller, shows the second branch.
-                If Perfil.b = 2 * Perfil.d / 3 Then
+                ' bp >= 2d/3 shows the U2 = 0.90 row, as the calculation takes it.
+                If Perfil.b >= 2 * Perfil.d / 3 Then
                     lblnhMayor.Visible = True
                     pbxbpMayor.Visible = True
                     lblU2Mayor.Visible = True
@@ -176,9 +175,9 @@ Public Class frmAnIRPatinAtornillado
                 lblcmRuInt.Visible = True
                 lblcmRu.Visible = True
                 ' The result is divided by 1000 before display. The second box also applies the
-                ' 0.09806 factor, matching the kN label beside it.
+                ' 9.806 factor, matching the kN label beside it.
                 txtRu.Text = Format(RtFractura / 1000, "#,##0.00")
-                txtRuInt.Text = Format((RtFractura * 0.09806 / 1000), "#,##0.00")
+                txtRuInt.Text = Format((RtFractura * 9.806 / 1000), "#,##0.00")
                 Paso = 13
 
             Case 13
@@ -190,7 +189,7 @@ Public Class frmAnIRPatinAtornillado
                 txtRyInt.Visible = True
 
                 txtRy.Text = Format(RtFluencia / 1000, "#,##0.00")
-                txtRyInt.Text = Format((RtFluencia * 0.09806 / 1000), "#,##0.00")
+                txtRyInt.Text = Format((RtFluencia * 9.806 / 1000), "#,##0.00")
                 Paso = 14
             Case 14
                 lblPrMaxima.Visible = True
@@ -201,13 +200,13 @@ Public Class frmAnIRPatinAtornillado
                 txtRtInt.Visible = True
 
                 txtRt.Text = Format(Rtension / 1000, "#,##0.00")
-                txtRtInt.Text = Format((Rtension * 0.09806 / 1000), "#,##0.00")
+                txtRtInt.Text = Format((Rtension * 9.806 / 1000), "#,##0.00")
                 ' Step 15 is skipped as well. Paso jumps to 16, the final step, so the next press
                 ' fills the summary form.
                 Paso = 16
 
             ' Copies fluencia, fractura and governing resistance into the summary form, using the
-            ' same /1000 and 0.09806 scaling as the earlier steps.
+            ' same /1000 and 9.806 scaling as the earlier steps.
             Case 16
                 FormaDatosIRTension.lblResistenciaFluencia.Visible = True
                 FormaDatosIRTension.lblRFluencia.Visible = True
@@ -216,7 +215,7 @@ Public Class frmAnIRPatinAtornillado
                 FormaDatosIRTension.lblcmPRFluencia.Visible = True
                 FormaDatosIRTension.lblcmPRFluenciaInt.Visible = True
                 FormaDatosIRTension.lblPrFluencia.Text = Format((RtFluencia / 1000), "#,##0.00")
-                FormaDatosIRTension.lblPrFluenciaInt.Text = Format((RtFluencia * 0.09806 / 1000), "#,##0.00")
+                FormaDatosIRTension.lblPrFluenciaInt.Text = Format((RtFluencia * 9.806 / 1000), "#,##0.00")
 
                 FormaDatosIRTension.lblResistenciaFractura.Visible = True
                 FormaDatosIRTension.lblRFractura.Visible = True
@@ -225,7 +224,7 @@ Public Class frmAnIRPatinAtornillado
                 FormaDatosIRTension.lblcmPrFrac.Visible = True
                 FormaDatosIRTension.lblcmPrFracInt.Visible = True
                 FormaDatosIRTension.lblPrFrac.Text = Format((RtFractura / 1000), "#,##0.00")
-                FormaDatosIRTension.lblPrFracInt.Text = Format((RtFractura * 0.09806 / 1000), "#,##0.00")
+                FormaDatosIRTension.lblPrFracInt.Text = Format((RtFractura * 9.806 / 1000), "#,##0.00")
 
                 FormaDatosIRTension.lblResistenciaMaxima.Visible = True
                 FormaDatosIRTension.lblRmax.Visible = True
@@ -234,7 +233,7 @@ Public Class frmAnIRPatinAtornillado
                 FormaDatosIRTension.lblcmPrMax.Visible = True
                 FormaDatosIRTension.lblcmPrMaxInt.Visible = True
                 FormaDatosIRTension.lblPrMax.Text = Format((Rtension / 1000), "#,##0.00")
-                FormaDatosIRTension.lblPrMaxInt.Text = Format((Rtension * 0.09806 / 1000), "#,##0.00")
+                FormaDatosIRTension.lblPrMaxInt.Text = Format((Rtension * 9.806 / 1000), "#,##0.00")
 
                 ' Hiding the button ends the sequence. Paso stays 16, so a visible button would
                 ' refill the summary form again.

@@ -805,7 +805,7 @@ Partial Class frmAnTodoAtornillado
         Me.lblcmRu.Name = "lblcmRu"
         Me.lblcmRu.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRu.TabIndex = 491
-        Me.lblcmRu.Text = "kg"
+        Me.lblcmRu.Text = "Ton"
         Me.lblcmRu.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRu.Visible = False
         '
@@ -831,7 +831,7 @@ Partial Class frmAnTodoAtornillado
         Me.lblcmRt.Name = "lblcmRt"
         Me.lblcmRt.Size = New System.Drawing.Size(30, 21)
         Me.lblcmRt.TabIndex = 489
-        Me.lblcmRt.Text = "kg"
+        Me.lblcmRt.Text = "Ton"
         Me.lblcmRt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRt.Visible = False
         '
@@ -914,7 +914,7 @@ Partial Class frmAnTodoAtornillado
         Me.lblcmRy.Name = "lblcmRy"
         Me.lblcmRy.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRy.TabIndex = 483
-        Me.lblcmRy.Text = "kg"
+        Me.lblcmRy.Text = "Ton"
         Me.lblcmRy.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRy.Visible = False
         '

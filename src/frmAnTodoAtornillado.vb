@@ -99,10 +99,10 @@ Public Class frmAnTodoAtornillado
                 txtRuInt.Visible = True
                 lblcmRuInt.Visible = True
                 lblcmRu.Visible = True
-                ' Forces are divided by 1000 before display. The second box applies the same
-                ' 0.09806 factor used for the stresses.
+                ' Forces are divided by 1000 before display. The second box applies the
+                ' 9.806 factor from kg to kN.
                 txtRu.Text = Format((RtFractura / 1000), "#,##0.00")
-                txtRuInt.Text = Format(((RtFractura * 0.09806) / 1000), "#,##0.00")
+                txtRuInt.Text = Format(((RtFractura * 9.806) / 1000), "#,##0.00")
                 Paso = 7
             Case 7
                 lblResitenciaFluencia.Visible = True
@@ -112,7 +112,7 @@ Public Class frmAnTodoAtornillado
                 lblcmRyInt.Visible = True
                 txtRyInt.Visible = True
                 txtRy.Text = Format((RtFluencia / 1000), "#,##0.00")
-                txtRyInt.Text = Format(((RtFluencia * 0.09806) / 1000), "#,##0.00")
+                txtRyInt.Text = Format(((RtFluencia * 9.806) / 1000), "#,##0.00")
                 Paso = 8
             Case 8
                 lblPrMaxima.Visible = True
@@ -122,7 +122,7 @@ Public Class frmAnTodoAtornillado
                 lblcmRtInt.Visible = True
                 txtRtInt.Visible = True
                 txtRt.Text = Format(Rtension / 1000, "#,##0.00")
-                txtRtInt.Text = Format(Rtension * 0.09806 / 1000, "#,##0.00")
+                txtRtInt.Text = Format(Rtension * 9.806 / 1000, "#,##0.00")
                 Paso = 9
             ' Copies yield, fracture and governing strengths into FormaDatosIRTension before it is
             ' shown, so the summary displays these values.
@@ -134,7 +134,7 @@ Public Class frmAnTodoAtornillado
                 FormaDatosIRTension.lblcmPRFluencia.Visible = True
                 FormaDatosIRTension.lblcmPRFluenciaInt.Visible = True
                 FormaDatosIRTension.lblPrFluencia.Text = Format((RtFluencia / 1000), "#,##0.00")
-                FormaDatosIRTension.lblPrFluenciaInt.Text = Format(((RtFluencia * 0.09806) / 1000), "#,##0.00")
+                FormaDatosIRTension.lblPrFluenciaInt.Text = Format(((RtFluencia * 9.806) / 1000), "#,##0.00")
 
                 FormaDatosIRTension.lblResistenciaFractura.Visible = True
                 FormaDatosIRTension.lblRFractura.Visible = True
@@ -143,7 +143,7 @@ Public Class frmAnTodoAtornillado
                 FormaDatosIRTension.lblcmPrFrac.Visible = True
                 FormaDatosIRTension.lblcmPrFracInt.Visible = True
                 FormaDatosIRTension.lblPrFrac.Text = Format((RtFractura / 1000), "#,##0.00")
-                FormaDatosIRTension.lblPrFracInt.Text = Format(((RtFractura * 0.09806) / 1000), "#,##0.00")
+                FormaDatosIRTension.lblPrFracInt.Text = Format(((RtFractura * 9.806) / 1000), "#,##0.00")
 
                 FormaDatosIRTension.lblResistenciaMaxima.Visible = True
                 FormaDatosIRTension.lblRmax.Visible = True
@@ -152,7 +152,7 @@ Public Class frmAnTodoAtornillado
                 FormaDatosIRTension.lblcmPrMax.Visible = True
                 FormaDatosIRTension.lblcmPrMaxInt.Visible = True
                 FormaDatosIRTension.lblPrMax.Text = Format(Rtension / 1000, "#,##0.00")
-                FormaDatosIRTension.lblPrMaxInt.Text = Format(Rtension * 0.09806 / 1000, "#,##0.00")
+                FormaDatosIRTension.lblPrMaxInt.Text = Format(Rtension * 9.806 / 1000, "#,##0.00")
 
                 ' Hiding the button ends the sequence. Paso stays at 9, so the summary is only
                 ' filled once per load.

@@ -1049,7 +1049,7 @@ Partial Class frmIRAlmaSoldada
         Me.lblcmRu.Name = "lblcmRu"
         Me.lblcmRu.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRu.TabIndex = 575
-        Me.lblcmRu.Text = "kg"
+        Me.lblcmRu.Text = "Ton"
         Me.lblcmRu.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRu.Visible = False
         '
@@ -1114,7 +1114,7 @@ Partial Class frmIRAlmaSoldada
         Me.lblcmRt.Name = "lblcmRt"
         Me.lblcmRt.Size = New System.Drawing.Size(30, 21)
         Me.lblcmRt.TabIndex = 570
-        Me.lblcmRt.Text = "kg"
+        Me.lblcmRt.Text = "Ton"
         Me.lblcmRt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRt.Visible = False
         '
@@ -1197,7 +1197,7 @@ Partial Class frmIRAlmaSoldada
         Me.lblcmRy.Name = "lblcmRy"
         Me.lblcmRy.Size = New System.Drawing.Size(29, 21)
         Me.lblcmRy.TabIndex = 564
-        Me.lblcmRy.Text = "kg"
+        Me.lblcmRy.Text = "Ton"
         Me.lblcmRy.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblcmRy.Visible = False
         '

@@ -159,7 +159,7 @@ Public Class frmIRAlmaSoldada
                 ' Values are divided by 1000 before display, so the box shows thousands of the
                 ' stored unit.
                 txtRu.Text = Format(RtFractura / 1000, "#,##0.00")
-                txtRuInt.Text = Format((RtFractura * 0.09806) / 1000, "#,##0.00")
+                txtRuInt.Text = Format((RtFractura * 9.806) / 1000, "#,##0.00")
                 Paso = 9
             Case 9
                 lblResitenciaFluencia.Visible = True
@@ -170,7 +170,7 @@ Public Class frmIRAlmaSoldada
                 lblcmRyInt.Visible = True
                 txtRyInt.Visible = True
                 txtRy.Text = Format(RtFluencia / 1000, "#,##0.00")
-                txtRyInt.Text = Format((RtFluencia * 0.09806) / 1000, "#,##0.00")
+                txtRyInt.Text = Format((RtFluencia * 9.806) / 1000, "#,##0.00")
 
                 Paso = 10
             Case 10
@@ -182,7 +182,7 @@ Public Class frmIRAlmaSoldada
                 lblcmRtInt.Visible = True
                 txtRtInt.Visible = True
                 txtRt.Text = Format(Rtension / 1000, "#,##0.00")
-                txtRtInt.Text = Format((Rtension * 0.09806) / 1000, "#,##0.00")
+                txtRtInt.Text = Format((Rtension * 9.806) / 1000, "#,##0.00")
                 Paso = 11
             ' This is the last step. It copies the yield, fracture and governing strengths to the
             ' summary form and hides the button. Paso stays 11, and with the button hidden no
@@ -198,7 +198,7 @@ Public Class frmIRAlmaSoldada
                 FormaDatosIRTension.lblcmPRFluenciaInt.Visible = True
 
                 FormaDatosIRTension.lblPrFluencia.Text = Format(RtFluencia / 1000, "#,##0.00")
-                FormaDatosIRTension.lblPrFluenciaInt.Text = Format((RtFluencia * 0.09806) / 1000, "#,##0.00")
+                FormaDatosIRTension.lblPrFluenciaInt.Text = Format((RtFluencia * 9.806) / 1000, "#,##0.00")
 
 
                 'SECCION FRACTURA ******************************************************************************
@@ -210,7 +210,7 @@ Public Class frmIRAlmaSoldada
                 FormaDatosIRTension.lblcmPrFracInt.Visible = True
 
                 FormaDatosIRTension.lblPrFrac.Text = Format(RtFractura / 1000, "#,##0.00")
-                FormaDatosIRTension.lblPrFracInt.Text = Format((RtFractura * 0.09806) / 1000, "#,##0.00")
+                FormaDatosIRTension.lblPrFracInt.Text = Format((RtFractura * 9.806) / 1000, "#,##0.00")
 
 
                 'SECCION PrMaxima ******************************************************************************
@@ -222,7 +222,7 @@ Public Class frmIRAlmaSoldada
                 FormaDatosIRTension.lblcmPrMaxInt.Visible = True
 
                 FormaDatosIRTension.lblPrMax.Text = Format(Rtension / 1000, "#,##0.00")
-                FormaDatosIRTension.lblPrMaxInt.Text = Format((Rtension * 0.09806) / 1000, "#,##0.00")
+                FormaDatosIRTension.lblPrMaxInt.Text = Format((Rtension * 9.806) / 1000, "#,##0.00")
 
 
                 btnAdelante.Visible = False
