@@ -1,7 +1,3 @@
-Partial Class SegundoOrden
-    Private Sub InitializeComponent()
-    End Sub
-End Class
 Partial Class SegundoOrdenNTC
     Private Sub InitializeComponent()
     End Sub
