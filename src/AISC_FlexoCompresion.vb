@@ -11,10 +11,10 @@ Public Class AISC_FlexoCompresion
         ' B2 rises without limit as Pentrepiso nears Pex and turns negative past it.
         B2x = 1 / (1 - (Pentrepiso / Pex))     'factor de amplificación por pandeo
         Prx = B2x * Pchx
-        ' The division by 1000 gives Pe1x in thousands of the force unit of E, so Prx must be in
+        ' The division by 1000 gives Pe1x in thousands of the force unit of E, so Pcv and Prx must be in
         ' that unit too.
         Pe1x = (3.1416 ^ 2 * E * Ix) / Lx ^ 2 / 1000     'Carga crítica de pandeo elástico
-        B1x = 1 / (1 - Prx / Pe1x)                                     'Factor de amplificación de miembros
+        B1x = 1 / (1 - (Pcv + Prx) / Pe1x)                                   'Factor de amplificación de miembros
         Mrx = B1x * Mcvx + B2x * Mchx                 'Flexión en sentido x
     End Sub
     Sub SegundoOrdenY(ByVal Ly As Double, ByVal Iy As Double, ByVal L As Double, ByVal Pentrepiso As Double, ByVal Pcv As Double, ByVal Pchy As Double, ByVal Vy As Double, ByVal Deltay As Double, ByVal Mcvy As Double, ByVal Mchy As Double, ByVal Rm As Double, ByRef Pey As Double, ByRef B2y As Double, ByRef Pe1y As Double, ByRef B1y As Double, ByRef Pry As Double, ByRef Mry As Double)
@@ -22,7 +22,7 @@ Public Class AISC_FlexoCompresion
         B2y = 1 / (1 - (Pentrepiso / Pey))    'factor de amplificación por pandeo lateral
         Pry = B2y * Pchy
         Pe1y = (3.1416 ^ 2 * E * Iy) / Ly ^ 2 / 1000     'Carga crítica de pandeo elástico
-        B1y = 1 / (1 - Pry / Pe1y)                                    'Factor de amplificación de miembros
+        B1y = 1 / (1 - (Pcv + Pry) / Pe1y)                                  'Factor de amplificación de miembros
         Mry = B1y * Mcvy + B2y * Mchy           'Flexión en sentido y
     End Sub
     Sub FlexoCompresion(ByVal Pr As Double, ByVal Pc As Double, ByVal Pcy As Double, ByVal Mrx As Double, ByVal Mcx As Double, ByVal Mry As Double, ByVal Mcy As Double, ByRef Suma As Double, ByRef Suma2 As Double)

@@ -17,7 +17,7 @@ Partial Public Class SegundoOrden
                     txtL.Focus()
                     Exit Sub
                 Else
-                    txtL.Text = L
+                    Lentre = CDbl(txtL.Text)
                     lblCargaVertical.Visible = True
                     lblPstory.Visible = True
                     txtPstory.Visible = True
