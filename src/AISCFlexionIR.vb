@@ -150,12 +150,12 @@ Public Class AISCFlexionIR
             End If
             MnFluencia = Rpc * Sxc
             Mrp = 0.9 * MnFluencia
+            ' rt shrinks as aw, the web-to-flange area ratio, grows.
+            rt = b / Math.Sqrt(12 * ((ho / d) + ((aw * h ^ 2) / (6 * ho * d))))
             FcrLateral = ((Cb * Math.PI ^ 2 * E) / ((Lb / rt) ^ 2)) * Math.Sqrt(1 + 0.078 * ((J * 1) / (Sx * ho)) * (Lb / rt) ^ 2)
             If FcrLateral > Fy Then
                 FcrLateral = Fy
             End If
-            ' rt shrinks as aw, the web-to-flange area ratio, grows.
-            rt = b / Math.Sqrt(12 * ((ho / d) + ((aw * h ^ 2) / (6 * ho * d))))
             Lp = 1.1 * rt * (E / Fy) ^ 0.5          'Longitudes límite
             Lr = 1.95 * rt * (E / fL) * (J / (Sx * ho) + ((J / (Sx * ho)) ^ 2 + 6.76 * (fL / E) ^ 2) ^ 0.5) ^ 0.5
             If Lb <= Lp Then

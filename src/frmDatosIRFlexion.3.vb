@@ -441,7 +441,7 @@ Partial Public Class frmDatosIRFlexion
             ' Lbb is read only on the computed-Cb path. Entering Cb directly leaves Lbb unchanged
             ' here.
             If txtLb.Text = "" Then
-                MsgBox("Anota el valor de Lb en Ton-m, si el valor es cero, anota a el cero")
+                MsgBox("Anota el valor de Lb en cm, si el valor es cero, anota a el cero")
                 txtLb.Focus()
                 Exit Sub
             End If

@@ -10,7 +10,7 @@ Partial Public Class frmDatosIRFlexion
     ''' </summary>
     Private Sub btnLb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLb.Click
         If txtLb.Text = "" Then
-            MsgBox("Anota el valor de Lb en Ton-m y vuelve a apretar el botón Lb")
+            MsgBox("Anota el valor de Lb en cm y vuelve a apretar el botón Lb")
             txtLb.Focus()
         Else
             ' Only emptiness is checked, and with Option Strict Off the text goes into Lbb through
