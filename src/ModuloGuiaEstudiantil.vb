@@ -77,6 +77,8 @@ Public Module ModuloGuiaEstudiantil
     Public FormaDatosLICompresion As frmDatosLICompresion
     Public FormaEspecificaciones As frmEspecificaciones
     Public FormaFlexion1y2 As frmFlexionNTC
+    Public FormaFlexoCompresion As frmFlexoCompresion
+    Public FormaFlexoCompresionNTC As frmFlexoxompresionNTC
     Public FormaIniciaFlexocompresion As frmIniciaFlexoCompresion
     Public FormaInicioFlexion As frmInicioFlexion
     Public FormaIntroduccionCompresion As frmIntroduccionCompresion
@@ -95,6 +97,8 @@ Public Module ModuloGuiaEstudiantil
     Public FormaIRTodo As frmAnTodoAtornillado
     Public FormaREsponsabilidad As frmResponsabilidad
     Public FormaSeccion As frmDatosSeccion
+    Public FormaSegundoOrden As SegundoOrden
+    Public FormaSegundoOrdenNTC As SegundoOrdenNTC
     Public FormaSoporte As frmSoporte
     Public FormaTeoriaTension As frmTensionTeoria
     Public Fu As Double

@@ -90,7 +90,7 @@ Public Class NTC_Flexocompresion
             LamP = .LamP
             LamA = .LamA
             '4.4.2
-            Py = Fy * Ag
+            Py = Fy * Ag / 1000
         End With
 
         Select Case Forma
@@ -167,12 +167,12 @@ Public Class NTC_Flexocompresion
 
                 End Select
             Case 3, 4
-                ' Classes 3 and 4 use elastic moduli and stay in kg·cm, unlike the class 1-2
-                ' branch. Mcx and Mcy are ByVal, so these values never reach the caller.
-                Mcx = 0.9 * Sx * Fy 'KGcm
-                Mcy = 0.9 * Sy * Fy 'KGcm
-                Suma = Pu / Rc + Muox / Mcx + Muoy / Mcy
-                Suma2 = Pu / Rc + Mmuox / Mcx + Mmuoy / Mcy
+                ' Classes 3 and 4 use elastic moduli, in t·m as the class 1-2 branch. Mcx and
+                ' Mcy are ByVal, so these values never reach the caller.
+                Mcx = 0.9 * Sx * Fy / 100000 'TONEL
+                Mcy = 0.9 * Sy * Fy / 100000 'TONEL
+                Suma = Pu / (Rc / 1000) + Muox / Mcx + Muoy / Mcy
+                Suma2 = Pu / (Rc / 1000) + Mmuox / Mcx + Mmuoy / Mcy
         End Select
 
     End Sub

@@ -123,7 +123,7 @@ Partial Public Class frmDatosIRFlexoCompresion
                     FormaFlexion1y2.txtLp3.Text = Format(LamdaP3, "##,##0.00")
                     FormaFlexion1y2.txtLa1.Text = Format(LamdaA1, "##,##0.00")
                     FormaFlexion1y2.txtLa2.Text = Format(LamdaA2, "##,##0.00")
-                    FormaFlexion1y2.txtLa2.Text = Format(LamdaA3, "##,##0.00")
+                    FormaFlexion1y2.txtLa3.Text = Format(LamdaA3, "##,##0.00")
                 End With
 
                 FormaFlexion1y2.grbSeccion.Visible = True
@@ -133,6 +133,168 @@ Partial Public Class frmDatosIRFlexoCompresion
         End Select
 
 
+    End Sub
+
+    Private Sub btnCalculaResistenciaCompresion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculaResistenciaCompresion.Click
+        'Calculo de resistencia para compresión
+        Select Case Especificacion
+            Case "AISC"
+                Compresion = New CompresionAISC_IR
+                Tipo = 0
+                Fexyy = 0.0
+                Feyy = 0.0
+                Fezz = 0.0
+                Fee = 0.0
+                Fcrxyz = 0.0
+                Pnn = 0.0
+                Rcc = 0.0
+                FcrQQ = 0.0
+                dee = 0.0
+                Aee = 0
+                Qss = 0.0
+                Qaa = 0.0
+                QQ = 0.0
+                Compresion.Compresion(Lxx, Lyy, Lzz, Fy, Perfil, Fexyy, Fezz, Fee, Fcrxyz, Pnn, Rcc, TipoCompresion, bee, hee, Aee, Felpp, Felaa, c11, c22, lamplamrpp, lamalamraa)
+                FormaIRCompresionAISC = New frmCompresionAISC
+                FormaIRCompresionAISC.Show()
+            Case "RCDF"
+                CompresionNTC = New NTC_Compresion
+                CompresionNTC.Compresion(1, 1, 1, Lxx, Lyy, Lzz, KLrxx, KLryy, KLrzz, Fy, Perfil, Feee, KLL, Fexx, Xxx, Feyy, Xyy, Fezz, Xzz, Fnn, Fett, Xminn, Aefe, RcDF, Tipo, kcc, LamdaaPatin, LamdaaAlma, rooPatin, rooAlma, bee, hee)
+                FormaIRCompresionNTC = New frmCompresionNTC
+                FormaIRCompresionNTC.Show()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Loads in Ton and Ton-m against the resistances as the results forms show them: Pc = Rcc /
+    ''' 1000, Mcx = Mrr / 100000, Mcy = Mrry / 100000 (AISC); RcDF in kg and MrxDF, MryDF in kg-cm
+    ''' (RCDF, rescaled inside Flexocompresion).
+    ''' </summary>
+    Private Sub btnCalculaResistenciaFlexoCompresion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculaResistenciaFlexoCompresion.Click
+        Select Case Especificacion
+            Case "AISC"
+                FlexocompresionAISC = New AISC_FlexoCompresion
+                Suma = 0
+                Suma2 = 0
+                FlexocompresionAISC.FlexoCompresion(Prr, Rcc / 1000, Rcc / 1000, Mrxx, Mrr / 100000, Mryy, Mrry / 100000, Suma, Suma2)
+                FormaFlexoCompresion = New frmFlexoCompresion
+                FormaFlexoCompresion.Show()
+            Case "RCDF"
+                FlexocompresionNTC = New NTC_Flexocompresion
+                SumaExt = 0
+                SumaSimple = 0
+                SumaCol = 0
+                FlexocompresionNTC.Flexocompresion(Perfil, Fy * Perfil.Area / 1000, Prr, RcDF, Muoxx, Mxuoxx, MrxDF, Muoyy, Mxuoyy, MryDF, SumaExt, SumaSimple, SumaCol)
+                FormaFlexoCompresionNTC = New frmFlexoxompresionNTC
+                FormaFlexoCompresionNTC.Show()
+        End Select
+    End Sub
+
+    Private Sub btnCalculaSegundoOrden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculaSegundoOrden.Click
+        Select Case Especificacion
+            Case "AISC"
+                FormaSegundoOrden = New SegundoOrden
+                FormaSegundoOrden.Show()
+            Case "RCDF"
+                FormaSegundoOrdenNTC = New SegundoOrdenNTC
+                FormaSegundoOrdenNTC.Show()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Reads the picked row by this grid's column order: ID, Nombre, Zx, Area, b/2tf, h/tw, d, h,
+    ''' tw, bf, tf, peso, Ix, Sx, rx, Iy, Zy, Sy, ry, J, Cw.
+    ''' </summary>
+    Private Sub gridTabla_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridTabla.CellClick
+        Dim Fil As Integer = gridTabla.CurrentCellAddress.Y
+        Perfil = New Seccion
+        Perfil.Forma = "IR"
+        Fy = 3515.0
+        Fu = 4570
+
+        lblAcero.Text = "Acero A-992"
+        lblFy.Text = "Fy = 3,515 kg/cm2   (345 MPa)"
+
+        With Perfil
+            .ID = gridTabla.Rows(Fil).Cells(0).Value
+            .Nombre = gridTabla.Rows(Fil).Cells(1).Value
+            lblNombre.Text = .Nombre
+            .Zx = gridTabla.Rows(Fil).Cells(2).Value
+            lblZx.Text = Format(.Zx, "##,##0")
+            .Area = gridTabla.Rows(Fil).Cells(3).Value
+            lblArea.Text = Format(.Area, "##,##0.00")
+            .LamP = gridTabla.Rows(Fil).Cells(4).Value
+            .LamA = gridTabla.Rows(Fil).Cells(5).Value
+            .d = gridTabla.Rows(Fil).Cells(6).Value
+            lbld.Text = Format(.d, "##,##0.00")
+            .h = gridTabla.Rows(Fil).Cells(7).Value
+            .ta = gridTabla.Rows(Fil).Cells(8).Value
+            lblta.Text = Format(.ta, "##,##0.00")
+            .b = gridTabla.Rows(Fil).Cells(9).Value
+            lblb.Text = Format(.b, "##,##0.00")
+            .tp = gridTabla.Rows(Fil).Cells(10).Value
+            lbltp.Text = Format(.tp, "##,##0.00")
+            .ho = (.d - .tp)
+            .Peso = gridTabla.Rows(Fil).Cells(11).Value
+            lblPeso.Text = Format(.Peso, "##,##0.00")
+            .Ix = gridTabla.Rows(Fil).Cells(12).Value
+            lblIx.Text = Format(.Ix, "##,##0")
+            .Sx = gridTabla.Rows(Fil).Cells(13).Value
+            lblSx.Text = Format(.Sx, "##,##0")
+            .rx = gridTabla.Rows(Fil).Cells(14).Value
+            lblrx.Text = Format(.rx, "##,##0.00")
+            .Iy = gridTabla.Rows(Fil).Cells(15).Value
+            lblIy.Text = Format(.Iy, "##,##0")
+            .Zy = gridTabla.Rows(Fil).Cells(16).Value
+            lblZy.Text = Format(.Zy, "##,##0")
+            .Sy = gridTabla.Rows(Fil).Cells(17).Value
+            lblSy.Text = Format(.Sy, "##,##0")
+            .ry = gridTabla.Rows(Fil).Cells(18).Value
+            lblry.Text = Format(.ry, "##,##0.00")
+            .J = gridTabla.Rows(Fil).Cells(19).Value
+            lblJ.Text = Format(.J, "##,##0")
+            .Ca = gridTabla.Rows(Fil).Cells(20).Value
+            lblCa.Text = Format(.Ca, "##,##0")
+            .Fy = Fy
+            .Fu = Fu
+        End With
+
+        KLrxx = Lxx / Perfil.rx
+        KLryy = Lyy / Perfil.ry
+        KLrzz = Lzz
+
+        grbSeccion.Visible = True
+        grbMedidas.Visible = True
+        If Perfil.LamP < 13.49 Then
+            txtTipoPatinComp.Text = "Compacta"
+            TipoPatinCompresion = 2.0
+        Else
+            txtTipoPatinComp.Text = "Esbelta"
+            TipoPatinCompresion = 3.0
+        End If
+        If Perfil.LamA < 35.9 Then
+            txtTipoAlmaComp.Text = "Compacta"
+            TipoAlmaCompresion = 2.0
+        Else
+            txtTipoAlmaComp.Text = "Esbelta"
+            TipoAlmaCompresion = 3.0
+        End If
+        If Perfil.LamP < 13.49 And Perfil.LamA < 35.9 Then
+            Tema = "No Esbelta"
+        Else
+            Tema = "Esbelta"
+        End If
+        lblTipoCompresion.Visible = True
+        lblTipoPatinComp.Visible = True
+        txtTipoPatinComp.Visible = True
+        lblTipoAlmaComp.Visible = True
+        txtTipoAlmaComp.Visible = True
+
+        If Analisis = "Primero" Then
+            btnCalculaSegundoOrden.Visible = True
+        Else
+            btnCalculaResistenciaCompresion.Visible = True
+        End If
     End Sub
 
     Private Sub btnAISC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAISC.Click
