@@ -61,8 +61,6 @@ Public Class CompresionAISC_IR
                 lamra = 1.49 * (E / Fy) ^ 0.5
                 If LamA > lamra Then
                     TipoSec = 4
-                Else
-                    TipoSec = 3
                 End If
         End Select
         Sec.TipoCom = TipoSec
@@ -79,11 +77,11 @@ Public Class CompresionAISC_IR
         If Fexy < Fe Then
             Fe = Fexy
         End If
-        ' Both branches meet at Fy/Fexy = 2.25: 0.658^2.25 and 0.877/2.25 are each about 0.39.
-        If Fy / Fexy < 2.25 Then
-            Fcr = (0.658 ^ (Fy / Fexy)) * Fy
+        ' Both branches meet at Fy/Fe = 2.25: 0.658^2.25 and 0.877/2.25 are each about 0.39.
+        If Fy / Fe < 2.25 Then
+            Fcr = (0.658 ^ (Fy / Fe)) * Fy
         Else
-            Fcr = 0.877 * Fexy
+            Fcr = 0.877 * Fe
         End If
         If TipoSec = 1 Or TipoSec = 2 Or TipoSec = 3 Then
             Pn = Fcr * Area                  'Carga nominal a compresión
@@ -107,7 +105,9 @@ Public Class CompresionAISC_IR
                 be = b   'Si el patín es no esbelto se pone total
             End If
             If LamA > lamalamra Then            'Pandeo local del alma
-                FelA = Fy * (c2 * (lamra / LamA) ^ 2)               'Esfuerzo elástico del alma
+                c1 = 0.18                  'Parámetros del alma (atiesado)
+                c2 = 1.31
+                FelA = Fy * (c2 * (lamra / LamA)) ^ 2               'Esfuerzo elástico del alma
                 he = h * (1 - c1 * (FelA / Fcr) ^ 0.5) * (FelA / Fcr) ^ 0.5       'Fórmula para pandeo elástico Kitamoto
                 If he > h Then
                     he = h

@@ -170,8 +170,6 @@ Public Class NTC_Compresion
 
                 If LamA > 1.47 * Math.Sqrt(2040000 / Fy) Then
                     TipoSec = 4 'Muy esbelto 1
-                Else
-                    TipoSec = 3 'No compacta*      1
                 End If
 
             Case "3PL"
@@ -229,10 +227,10 @@ Public Class NTC_Compresion
                         roAlma = (1 - 0.22 / lamdaAlma) / lamdaAlma
                         de = h * roAlma
                         If de > h Then de = h
-                        ' Removes the ineffective parts of both flanges and of the web from the
-                        ' gross area.
-                        Ae = Ag - (2 * (bfs - be) * tf + (h - de) * tw)
                     End If
+                    ' Removes the ineffective parts of both flanges and of the web from the
+                    ' gross area.
+                    Ae = Ag - (2 * (bfs - be) * tf + (h - de) * tw)
 
                 Case "LI"
                     'Elementos atiesados comprimidos tabla 93.2-

@@ -125,10 +125,10 @@ Partial Class frmCompresionAISC
                 txthta.Text = Format(ModuloGuiaEstudiantil.Perfil.LamA, "##,##0.00")
                 txtbtp.Text = Format(ModuloGuiaEstudiantil.Perfil.LamP, "##,##0.00")
                 lblPandeoLocalPatines.Visible = True
-                ' Only a flange type above 3 opens the flange stress-ratio steps (7, then 81 and 8
+                ' Only a slender flange (type 3) opens the flange stress-ratio steps (7, then 81 and 8
                 ' when the flange is reduced). Any other value skips directly to the web check in
                 ' step 9.
-                If ModuloGuiaEstudiantil.TipoPatinCompresion > 3 Then
+                If ModuloGuiaEstudiantil.TipoPatinCompresion > 2 Then
                     lblPandeoLocalPatines.Text = "La relación b/t del patín es mayor que el límite, puede existir pandeo local, se revisará la relación de esfuerzos"
                     lblPandeoLocalPatines.BackColor = Color.Tomato
                     If ModuloGuiaEstudiantil.Perfil.LamP < ModuloGuiaEstudiantil.lamplamrpp Then
@@ -192,11 +192,8 @@ Partial Class frmCompresionAISC
                     lblPandeoAlma.Visible = True
                     lblPandeoAlma.Text = "La relación h / ta es menor que el límite, no hay pandeo local en el alma"
                     lblPandeoAlma.BackColor = Color.Green
-                    ' When neither web nor flange is below type 3 in this branch, Paso is not
-                    ' changed here.
-                    If ModuloGuiaEstudiantil.TipoPatinCompresion < 3 Then
-                        ModuloGuiaEstudiantil.Paso = 13
-                    End If
+                    ' A reduced flange went from step 8 straight to 12, so here no element is reduced.
+                    ModuloGuiaEstudiantil.Paso = 13
                 Else
                     lblPandeoAlma.Visible = True
                     lblPandeoAlma.Text = "La relación h/t del alma es mayor que el límite, puede existir pandeo local, se revisará la relación de esfuerzos"

@@ -217,7 +217,7 @@ Partial Public Class frmCompresionNTC
                 lblcmRcInt.Visible = True
                 ' The strength is divided by 1000 for display; RcDF = 125000 shows as "125.00".
                 txtRc.Text = Format(RcDF / 1000, "##,##.00")
-                txtRcInt.Text = Format((RcDF * 0.09806) / 1000, "##,##.00")
+                txtRcInt.Text = Format((RcDF * 9.806) / 1000, "##,##.00")
                 Paso = 13
 
 
