@@ -2,10 +2,6 @@ Partial Class SegundoOrden
     Private Sub InitializeComponent()
     End Sub
 End Class
-Partial Class SegundoOrdenNTC
-    Private Sub InitializeComponent()
-    End Sub
-End Class
 Public Class frmDatosLICompresion
     Inherits Form
     Friend pbxEjemplo, pbxEjemploLI76, pbxEjemploLI127 As New PictureBox
