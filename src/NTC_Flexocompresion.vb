@@ -37,7 +37,7 @@ Public Class NTC_Flexocompresion
         Iesy = SumaPu * Qy * Deltay / (SumaHy * Lcol)
 
         If Iesy > 0.3 Then
-            MsgBox("El índice de estabilidad Isx es mayor que 0.3, escoge un perfil más rígido")
+            MsgBox("El índice de estabilidad Isy es mayor que 0.3, escoge un perfil más rígido")
             Exit Sub
         End If
 
