@@ -17,7 +17,7 @@ Partial Public Class SegundoOrden
                     txtL.Focus()
                     Exit Sub
                 Else
-                    Lentre = CDbl(txtL.Text)
+                    txtL.Text = L
                     lblCargaVertical.Visible = True
                     lblPstory.Visible = True
                     txtPstory.Visible = True

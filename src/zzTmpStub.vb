@@ -1,7 +1,3 @@
-Partial Class SegundoOrdenNTC
-    Private Sub InitializeComponent()
-    End Sub
-End Class
 Public Class frmDatosLICompresion
     Inherits Form
     Friend pbxEjemplo, pbxEjemploLI76, pbxEjemploLI127 As New PictureBox
