@@ -93,6 +93,8 @@ Public Module ModuloGuiaEstudiantil
     Public FormaIRSoldada As frmIRAlmaSoldada
     Public FormaIRTension As frmAnEfectivaIRAlmaAtornillada
     Public FormaIRTodo As frmAnTodoAtornillado
+    Public FormaLICompresionAISC As frmCompresionLIAISC
+    Public FormaLICompresionNTC As frmCompresionLINTC
     Public FormaREsponsabilidad As frmResponsabilidad
     Public FormaSeccion As frmDatosSeccion
     Public FormaSoporte As frmSoporte

@@ -240,13 +240,14 @@ Public Class NTC_Compresion
                     If lamdaPatin <= 0.673 Then
                         be = bfs
                     Else
-                        rooPatin = (1 - 0.22 / lamdaPatin) / lamdaPatin
-                        be = bfs * rooPatin
+                        roPatin = (1 - 0.22 / lamdaPatin) / lamdaPatin
+                        be = bfs * roPatin
                         If be > bfs Then be = bfs
 
                     End If
-                    ' The LI effective area counts two elements of width be and thickness tf.
-                    Ae = 2 * be * tf
+                    ' The LI effective area takes the width lost in both legs, of thickness tf, off
+                    ' the gross area.
+                    Ae = Ag - 2 * (bfs - be) * tf
 
             End Select
 

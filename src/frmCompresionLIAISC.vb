@@ -320,7 +320,7 @@ Public Class frmCompresionLIAISC
                 ' handles Paso 14.
                 btnAdelante.Visible = False
                 FormaDatosLICompresion.lblLetreroRc.Visible = True
-                If Aee < Perfil.Area Then
+                If Aee >= Perfil.Area Then
                     FormaDatosLICompresion.lblLetreroRc.Text = "Resistencia al Pandeo por Flexión"
                 Else
                     FormaDatosLICompresion.lblLetreroRc.Text = "Resistencia al Pandeo por Flexión y Pandeo Local"
@@ -333,13 +333,13 @@ Public Class frmCompresionLIAISC
                 FormaDatosLICompresion.txtRc.Text = Format(Rcc / 1000, "##,##0.00")
                 FormaDatosLICompresion.txtRcInt.Text = Format((Rcc * 9.806 / 1000), "##,##0.00")
                 FormaDatosLICompresion.lblKLrEquivalente.Visible = True
-                ' For AISC, only Lrxx is reported back to the data form. For other specifications,
-                ' both KLrxx and KLrzz are shown.
+                ' For AISC, only the equivalent Klrr is reported back to the data form. For other
+                ' specifications, both KLrxx and KLrzz are shown.
                 If Especificacion = "AISC" Then
                     FormaDatosLICompresion.lblKLrEquivalente.Text = "Lc/r equivalente"
                     FormaDatosLICompresion.lblKLx.Visible = True
                     FormaDatosLICompresion.txtKLx.Visible = True
-                    FormaDatosLICompresion.txtKLx.Text = Format(Lrxx, "##,##0.00")
+                    FormaDatosLICompresion.txtKLx.Text = Format(Klrr, "##,##0.00")
 
                 Else
                     FormaDatosLICompresion.lblKLrEquivalente.Text = "KL/r equivalente"
