@@ -69,15 +69,16 @@ Public Class AISC_2016Cortante
                         VnConAtiesador = 0.6 * Fy * Aw * Cv2                               'Es lo mismo que lo anterior
                         VrConAtiesador = 0.9 * VnConAtiesador
                     Else
-                        Tension = True       'Variable booleana usada para inferir si se va a factorizar el resultado final 'Cv2 depende de kv que depende de si tiene atiesador
+                        ' Tension field only for a web with stiffeners.
+                        Tension = Atiesador       'Variable booleana usada para inferir si se va a factorizar el resultado final 'Cv2 depende de kv que depende de si tiene atiesador
                         If LamA <= 1.37 * (2.04E+06 * kv / Fy) ^ 0.5 Then
                             Cv2 = 1.1 * (kv * E / Fy) ^ 0.5 / LamA
                         Else
                             Cv2 = (2040000 * 1.51 * kv) / (Fy * LamA ^ 2)
                         End If         'kv depende de sin tiene atiesador
                     End If
-                    ' When either ratio is small the denominator leaves out the at/h term.
-                    If Aw / (b * tp) <= 2.5 Or h / b <= 6 Then
+                    ' When both ratios are small the denominator leaves out the at/h term.
+                    If Aw / (b * tp) <= 2.5 And h / b <= 6 Then
                         VnTension = 0.6 * Fy * Aw * (Cv2 + (1 - Cv2) / (1.15 * (1 + (at / h) ^ 2) ^ 0.5))
                     Else
                         VnTension = 0.6 * Fy * Aw * (Cv2 + (1 - Cv2) / (1.15 * (at / h + (1 + (at / h) ^ 2) ^ 0.5)))

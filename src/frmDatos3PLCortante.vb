@@ -27,6 +27,7 @@ Public Class frmDatos3PLCortante
             Cv11 = 0
             Cv22 = 0
             kvv = 0
+            CampoT = False
 
             CortanteAISC.Cortante(Perfil, Atiesa, att, VnCon, VnSin, VnT, VrCon, VrSin, VrT, CampoT, Cv11, Cv22, kvv)
 
@@ -181,6 +182,7 @@ Public Class frmDatos3PLCortante
             Cvv = 0
 
             kvv = 0
+            CampoT = False
 
             ' The NTC calculation passes Cvv and kvv, where the AISC path passes Cv11, Cv22 and
             ' kvv.
@@ -272,22 +274,19 @@ Public Class frmDatos3PLCortante
 
             If Atiesa = False Then
 
-                FormaIRCortante.grbSeccionIR.Visible = True
+                FormaIRCortanteNTC.grbSeccionIR.Visible = True
 
                 'Exporta datos
                 With FormaIRCortanteNTC
-                    .lblNombre.Text = Perfil.Nombre
-                    .lblAtotal3PL.Text = Format(Perfil.Area, "##,##0.00")
-                    .lblAreaAlma3PL.Text = Format(Aalma, "##,##0.00")
-                    .txta.Text = Format(att, "##,##0.00")
-                    .txth3P.Text = Format(Perfil.h, "##,##0.00")
-                    .lblah3PL.Text = Format(ahh, "##,##0.00")
-                    .lblht3PL.Text = Format(Perfil.LamA, "##,##0.00")
-                    .txtb3PL.Text = Format(Perfil.b, "##,##0.00")
-                    .txttp3PL.Text = Format(Perfil.tp, "##,##0.00")
-                    .txtd3PL.Text = Format(Perfil.d, "##,##0.00")
-                    .txth3PL.Text = Format(Perfil.h, "##,##0.00")
-                    .txtta3PL.Text = Format(Perfil.ta, "##,##0.00")
+                    .lblNombreIR.Text = Perfil.Nombre
+                    .txtb.Text = Format(Perfil.b, "##,##0.00")
+                    .txttp.Text = Format(Perfil.tp, "##,##0.00")
+                    .txtd.Text = Format(Perfil.d, "##,##0.00")
+                    .txtta.Text = Format(Perfil.ta, "##,##0.00")
+                    .txthIR.Text = Format(Perfil.h, "##,##0.00")
+                    .lblAreaIR.Text = Format(Perfil.Area, "##,##0.00")
+                    .lblAreaAlmaIR.Text = Format(Aalma, "##,##0.00")
+                    .lblhtaIR.Text = Format(Perfil.LamA, "##,##0.00")
 
                 End With
 
@@ -336,7 +335,7 @@ Public Class frmDatos3PLCortante
 
         ' Only an empty box is caught here. What can be typed is limited by the KeyPress handlers.
         If txtb.Text = "" Then
-            MsgBox("Anota el valor de bp en Ton-m")
+            MsgBox("Anota el valor de bp en cm")
             txtb.Focus()
             Exit Sub
         Else
@@ -344,7 +343,7 @@ Public Class frmDatos3PLCortante
         End If
 
         If txttp.Text = "" Then
-            MsgBox("Anota el valor de tp en Ton-m")
+            MsgBox("Anota el valor de tp en cm")
             txttp.Focus()
             Exit Sub
         Else
@@ -352,7 +351,7 @@ Public Class frmDatos3PLCortante
         End If
 
         If txtd.Text = "" Then
-            MsgBox("Anota el valor de d en Ton-m")
+            MsgBox("Anota el valor de d en cm")
             txtd.Focus()
             Exit Sub
         Else
@@ -360,7 +359,7 @@ Public Class frmDatos3PLCortante
         End If
 
         If txtta.Text = "" Then
-            MsgBox("Anota el valor de ta en Ton-m")
+            MsgBox("Anota el valor de ta en cm")
             txtta.Focus()
             Exit Sub
         Else

@@ -12,11 +12,6 @@ Public Class frmDatosLICompresion
     Friend lblKLx, lblKLz, lblKLrEquivalente, lblLetreroRc, lblRc, lblcmRc, lblcmRcInt As New Label
     Friend txtKLx, txtKLz, txtRc, txtRcInt As New TextBox
 End Class
-Public Class frmDatosIRCortante
-    Inherits Form
-    Friend pbxEjemplo As New PictureBox
-    Friend lblResistenciaSin, lblVrSin, lbltxtVrSin, lbltxtVrSinInt, lblcmVrSin, lblcmVrSinInt As New Label
-End Class
 Public Class frmResponsabilidad
     Inherits Form
 End Class
