@@ -50,7 +50,7 @@ Public Class AISC_2016Cortante
                     End If
                     VnConAtiesador = 0.6 * Fy * Aw * Cv1
                     VrConAtiesador = 0.9 * VnConAtiesador
-                    VnSinAtiesador = 0.6 * Fy * Aw * ((1.1 * (5.34 * E / Fy) ^ 0.5) / LamA)
+                    VnSinAtiesador = 0.6 * Fy * Aw * Math.Min(1, (1.1 * (5.34 * E / Fy) ^ 0.5) / LamA)
                     VrSinAtiesador = 0.9 * VnSinAtiesador
                 Else
                     kv = 5.34

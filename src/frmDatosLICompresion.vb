@@ -68,8 +68,20 @@ Partial Public Class frmDatosLICompresion
             Else
                 Lzz = CDbl(txtLz.Text)
             End If
-            Kxx = CDbl(txtKx.Text)
-            Kzz = CDbl(txtKz.Text)
+            If txtKx.Text = "" Then
+                MsgBox("Anota el valor de Kx")
+                txtKx.Focus()
+                Exit Sub
+            Else
+                Kxx = CDbl(txtKx.Text)
+            End If
+            If txtKz.Text = "" Then
+                MsgBox("Anota el valor de Kz")
+                txtKz.Focus()
+                Exit Sub
+            Else
+                Kzz = CDbl(txtKz.Text)
+            End If
         End If
 
         gridTabla.Enabled = True

@@ -200,14 +200,15 @@ Partial Public Class frmIRCortante2016
                             lblResistenciaCon.Visible = True
                             lblResistenciaCon.Text = "Resistencia al Cortante del alma con atiesadores"
 
-                            ' When VrCon is zero, VnCon is set to VnSin before the two boxes below
-                            ' are filled. The new value stays in the shared field for later reads.
+                            ' When VrCon is zero the web falls back to the unstiffened values, which
+                            ' stay in the shared fields for later reads.
                             If VrCon = 0 Then
                                 VnCon = VnSin
+                                VrCon = VrSin
                             End If
 
-                            txtVrCon.Text = Format((VnCon / 1000), "##,##0.00")
-                            txtVrConInt.Text = Format((VnCon * 9.806) / 1000, "##,##0.00")
+                            txtVrCon.Text = Format((VrCon / 1000), "##,##0.00")
+                            txtVrConInt.Text = Format((VrCon * 9.806) / 1000, "##,##0.00")
                             pbxVrCon.Visible = True
                             txtVrCon.Visible = True
                             txtVrConInt.Visible = True

@@ -82,6 +82,11 @@ Public Class CortanteTests
         Vr("74.39", "729.47", datos.lbltxtVrSin, datos.lbltxtVrSinInt)
         Vr("86.51", "848.34", datos.lbltxtVrCon, datos.lbltxtVrConInt)
         Vr("85.29", "836.39", datos.lbltxtVrT, datos.lbltxtVrTInt)
+        ' Stocky web with stiffeners, a = 60; bp 30, tp 2, d 64, ta 1: h/ta = 60 <= 61.24, so Cv1 = 1 with
+        ' or without them: Vr = 0.9 x 0.6 x 3,515 x 60 = 113,886 kg, also in step 5's Vr box.
+        datos = Corre3PL(True, "60", "30", "2", "64", "1")
+        Vr("113.89", "1,116.77", datos.lbltxtVrSin, datos.lbltxtVrSinInt)
+        Assert.Equal("113.89", FormaIRCortante.txtVrCon.Text)
     End Sub
 
     <Fact>

@@ -111,6 +111,8 @@ Public Class LICompresionTests
         datos.btnRCDF.PerformClick()
         datos.txtLx.Text = "300"
         Assert.Equal({"Anota el valor de Lz"}, Mensajes(Sub() datos.btnGuardaDatos.PerformClick()))
+        datos.txtLz.Text = "100" : datos.txtKx.Text = ""
+        Assert.Equal({"Anota el valor de Kx"}, Mensajes(Sub() datos.btnGuardaDatos.PerformClick()))
         Assert.False(datos.gridTabla.Enabled)
     End Sub
 End Class
