@@ -260,6 +260,8 @@ Public Class NTC_Compresion
             'Factor de resisntecia 3PL y IR Para 95.1-1
             FacRes = 0.9
             Rc = FacRes * Fn * Ag
+            ' No effective area: zero tells the results forms to show the gross-area formula.
+            Ae = 0
         End If
 
     End Sub

@@ -35,7 +35,6 @@ Partial Public Class frmDatosSeccion
                 'Especificación RCDF
             Case Is = "RCDF"
                 CompresionNTC = New NTC_Compresion
-                Aefe = 0
                 CompresionNTC.Compresion(1, 1, 1, Lxx, Lyy, Lzz, KLrxx, KLryy, KLrzz, Fy, Perfil, Feee, KLL, Fexx, Xxx, Feyy, Xyy, Fezz, Xzz, Fnn, Fett, Xminn, Aefe, RcDF, Tipo, kcc, LamdaaPatin, LamdaaAlma, rooPatin, rooAlma, bee, hee)
                 FormaIRCompresionNTC = New frmCompresionNTC
                 FormaIRCompresionNTC.Show()
