@@ -279,11 +279,6 @@ Partial Public Class frmDatosIRFlexoCompresion
             txtTipoAlmaComp.Text = "Esbelta"
             TipoAlmaCompresion = 3.0
         End If
-        If Perfil.LamP < 13.49 And Perfil.LamA < 35.9 Then
-            Tema = "No Esbelta"
-        Else
-            Tema = "Esbelta"
-        End If
         lblTipoCompresion.Visible = True
         lblTipoPatinComp.Visible = True
         txtTipoPatinComp.Visible = True
