@@ -305,6 +305,8 @@ Partial Public Class frmIRCortante2016
                         txtVrConInt.Visible = True
                         lblcmVrCon.Visible = True
                         lblcmVrConInt.Visible = True
+                        ' As in step 5, a web without stiffeners (VrCon zero) shows its unstiffened Vr.
+                        If VrCon = 0 Then VrCon = VrSin
                         txtVrCon.Text = Format((VrCon / 1000), "##,##0.00")
                         txtVrConInt.Text = Format((VrCon * 9.806) / 1000, "##,##0.00")
                         Paso = 11

@@ -70,10 +70,11 @@ Public Class CortanteTests
     Sub PL3SinYConAtiesadoresAISC()
         ' A-572 (Fy 3,515); bp 16, tp 2.5, d 105, ta 0.8: h = 100, Aw = h ta = 80 cm2, h/ta = 125.
         ' 0.6 Fy Aw = 168,720 kg. Without stiffeners kv = 5.34: Cv1 = 1.1 √(5.34 E/Fy) / 125 = 61.24 / 125
-        ' = 0.4899; Vr = 0.9 x 168,720 x 0.4899 = 74,390 kg. No tension field without stiffeners.
+        ' = 0.4899; Vr = 0.9 x 168,720 x 0.4899 = 74,390 kg, also in step 10's Vr box. No tension field without stiffeners.
         Dim datos = Corre3PL(True, "", "16", "2.5", "105", "0.8")
         Vr("74.39", "729.47", datos.lbltxtVrSin, datos.lbltxtVrSinInt)
         Assert.False(datos.lbltxtVrCon.Visible Or datos.lbltxtVrT.Visible)
+        Assert.Equal("74.39", FormaIRCortante.txtVrCon.Text)
         ' a = 150: a/h = 1.5, kv = 5 + 5/1.5² = 7.222; Cv1 = 1.1 √(kv E/Fy) / 125 = 71.22 / 125 = 0.5697;
         ' Vr = 0.9 x 168,720 x 0.5697 = 86,514 kg. G2.2: 125 > 1.37 √(kv E/Fy) = 88.70, so
         ' Cv2 = 1.51 kv E / (Fy 125²) = 0.4051; h/bp = 6.25 > 6, so the a/h term stays in the denominator:

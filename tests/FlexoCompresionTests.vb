@@ -58,9 +58,11 @@ Public Class FlexoCompresionTests
     ' Whole column: 80/170.64 + 15/34.48 + 3/11.04 = 1.176 → 1.18.
     <Fact>
     Sub NTCSegundoOrdenLlegaALasSumasDeInteraccion()
+        LamdaP1 = 0 ' as at the start, before any flexion exercise has set the NTC limits
         Dim forma = Seccion(Datos("RCDF"))
         Resistencias(forma, "RCDF")
         Assert.Equal({"170.64", "34.48", "11.04", "0.75", "1.18"}, {forma.txtPc.Text, forma.txtMcx.Text, forma.txtMcy.Text, forma.txtSumaExtremos.Text, forma.txtSumaCompleta.Text})
+        Assert.Equal("7.23", Abierta(Of frmFlexionNTC)().txtLp1.Text)
     End Sub
 
     ''' <summary>First order: the amplification form opened and walked on the typed story loads; returns its Adelante.</summary>
