@@ -11,14 +11,7 @@ Partial Public Class frmDatosIRFlexion
         ' before the student picks a code.
         Me.IRTableAdapter.Fill(Me.IRDataSet2.IR)
 
-        ' Fixed slenderness limits for this screen; nothing else on it recomputes them, so
-        ' edit these values here.
-        LamdaP1 = 7.226999999999999
-        LamdaP2 = 9.1542
-        LamdaP3 = 24.09
-        LamdaA1 = 59.020500000000006
-        LamdaA2 = 90.57839999999999
-        LamdaA3 = 137.31300000000002
+        LimitesEsbeltez()
 
         ' These four boxes are filled whatever code is chosen. "##,##0.00" rounds to two
         ' decimals and groups thousands using the current culture, so 9.1542 shows as "9.15"
@@ -53,5 +46,18 @@ Partial Public Class frmDatosIRFlexion
         ' Puts keyboard focus on the RCDF button once loading finishes.
         btnRCDF.Focus()
 
+    End Sub
+
+    ''' <summary>
+    ''' Fixed slenderness limits for this screen and for the NTC flexion of flexocompression;
+    ''' nothing recomputes them, so edit these values here.
+    ''' </summary>
+    Friend Shared Sub LimitesEsbeltez()
+        LamdaP1 = 7.226999999999999
+        LamdaP2 = 9.1542
+        LamdaP3 = 24.09
+        LamdaA1 = 59.020500000000006
+        LamdaA2 = 90.57839999999999
+        LamdaA3 = 137.31300000000002
     End Sub
 End Class

@@ -102,14 +102,8 @@ Partial Public Class frmDatosIRFlexoCompresion
                 ' which the AISC call does not take.
                 FlexionNTC.Flexion(Cbb, Lbb, Perfil, TipoFlexion, TipoPatin, TipoAlma, Xrr, Xuu, Lrr, Luu, Mpp, Myyy, Meee, MrFF, MnLatt, MrLatt, MnLocc, MrLocc, MrxDF, MryDF, kcc)
                 Mrry = 3163.5 * Perfil.Zy
-                ' The fixed NTC slenderness limits that frmDatosIRFlexion's Load also sets, read by
-                ' frmFlexionNTC's Load and by the boxes below.
-                LamdaP1 = 7.226999999999999
-                LamdaP2 = 9.1542
-                LamdaP3 = 24.09
-                LamdaA1 = 59.020500000000006
-                LamdaA2 = 90.57839999999999
-                LamdaA3 = 137.31300000000002
+                ' frmFlexionNTC's Load and the boxes below read the fixed NTC slenderness limits.
+                frmDatosIRFlexion.LimitesEsbeltez()
                 FormaFlexion1y2 = New frmFlexionNTC
 
                 With Perfil
