@@ -97,7 +97,15 @@ Public Class AISCCortanteIR
                     ' For these compact webs the resistance factor is 1.0, so Vr equals Vn.
                     VrSinAtiesador = VnSinAtiesador
                 Else
-                    VnSinAtiesador = 0.6 * Fy * Aw
+                    kv = 5
+                    If LamA <= 1.1 * Math.Sqrt(kv * E / Fy) Then
+                        Cv = 1
+                    ElseIf LamA <= 1.37 * Math.Sqrt(E * kv / Fy) Then
+                        Cv = (1.1 * Math.Sqrt(kv * E / Fy)) / LamA
+                    Else
+                        Cv = 1.51 * E * kv / (Fy * LamA ^ 2)
+                    End If
+                    VnSinAtiesador = 0.6 * Fy * Aw * Cv
                     VrSinAtiesador = 0.9 * VnSinAtiesador
                 End If
                 ' Stiffeners are not evaluated for IR/IS, so the stiffened result just mirrors the
