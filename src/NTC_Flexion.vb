@@ -238,10 +238,10 @@ Public Class NTC_Flexion
                     If MrLat <> 0 Then
                         If MrLat < Mr Then
                             Mr = MrLat
-                            If MrLoc <> 0 Then
-                                If MrLoc < Mr Then
-                                    Mr = MrLoc
-                                End If
+                        End If
+                        If MrLoc <> 0 Then
+                            If MrLoc < Mr Then
+                                Mr = MrLoc
                             End If
                         End If
                     Else
@@ -298,7 +298,6 @@ Public Class NTC_Flexion
                             MrLoc = Mrp
                         End If
                     Else
-                        ha = b
                         Gamma_3 = (ha * tp * (h) ^ 2) / d + (tw * (h) ^ 3) / (3 * d)
                         MrLoc = phi_b * Fy * Gamma_3
                     End If
