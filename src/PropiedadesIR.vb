@@ -17,7 +17,7 @@ Public Class PropiedadesIR
         Sy = Iy / (b / 2)
         Rx = Math.Sqrt(Ix / A)
         Ry = Math.Sqrt(Iy / A)
-        Zx = b * ep * h1 + ((h1 - (ep / 2)) ^ 2) * ea / 4
+        Zx = b * ep * h1 + (h ^ 2) * ea / 4
         Zy = (ep * (b ^ 2) / 2) + ((ea ^ 2) * (d - 2 * ep) / 4)
         Ca = Iy * (h1 ^ 2) / 4
         J = 2 * ((ep ^ 3) * b / 3) + ((ea ^ 3) * h / 3)
