@@ -359,6 +359,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub
             MsgBox("Anota un número")
             txtL.Text = ""
+            e.Handled = True
         End If
     End Sub
     ''' <summary>
@@ -371,6 +372,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub
             MsgBox("Anota un número")
             txtPstory.Text = ""
+            e.Handled = True
         End If
     End Sub
     ''' <summary>
@@ -383,6 +385,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtPnt.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtHx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtHx.KeyPress
@@ -392,6 +395,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtHx.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtPltx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPltx.KeyPress
@@ -401,6 +405,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtPltx.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtMntx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMntx.KeyPress
@@ -410,6 +415,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtMntx.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtMltx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMltx.KeyPress
@@ -419,6 +425,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtMltx.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtDeltaX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDeltaX.KeyPress
@@ -428,6 +435,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtDeltaX.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtHy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtHy.KeyPress
@@ -437,6 +445,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtHy.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtPlty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPlty.KeyPress
@@ -446,6 +455,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtPlty.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtMntY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMntY.KeyPress
@@ -455,6 +465,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtMntY.Text = ""
+            e.Handled = True
         End If
     End Sub
     Private Sub txtMltY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMltY.KeyPress
@@ -464,6 +475,7 @@ Partial Public Class SegundoOrden
             If KeyAscii = 8 Then Exit Sub 'para retroceso de borrado
             MsgBox("Anota un número")
             txtMltY.Text = ""
+            e.Handled = True
         End If
     End Sub
 End Class
