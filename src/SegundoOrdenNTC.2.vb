@@ -37,7 +37,7 @@ Partial Public Class SegundoOrdenNTC
         Qyy = 2
 
         'Coloca el punto intermitente en el cuadro de texto L 
-        txtL.Focus()
+        txtL.Select()
     End Sub
 #End Region
 End Class
