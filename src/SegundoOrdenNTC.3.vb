@@ -3,12 +3,12 @@ Partial Public Class SegundoOrdenNTC
 
     ''' <summary>
     ''' Each click runs the single step chosen by Paso and then advances it. A step that finds an
-    ''' empty field exits without changing Paso, so the next click repeats that step.
+    ''' empty or non-numeric field exits without changing Paso, so the next click repeats that step.
     ''' </summary>
     Private Sub btnAdelante_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdelante.Click
         Select Case Paso
             Case 1
-                ' Only empty text is rejected, here and in the later steps.
+                ' Only empty text is rejected here; the later steps reject any text that is not a number.
                 If txtL.Text = "" Then
                     MsgBox("Anota la longitud del entrepiso, L")
                     txtL.Focus()
@@ -24,7 +24,7 @@ Partial Public Class SegundoOrdenNTC
                 txtPstory.Focus()
                 Paso = 2
             Case 2
-                If txtPstory.Text = "" Then
+                If Not IsNumeric(txtPstory.Text) Then
                     MsgBox("Anota la carga vertical total del entrepiso, Pstory")
                     Exit Sub
                 End If
@@ -42,7 +42,7 @@ Partial Public Class SegundoOrdenNTC
                 txtPcv.Focus()
                 Paso = 3
             Case 3
-                If txtPcv.Text = "" Then
+                If Not IsNumeric(txtPcv.Text) Then
                     MsgBox("Anota la carga vertical total de la columna, Pti")
                     Exit Sub
                 End If
@@ -53,7 +53,7 @@ Partial Public Class SegundoOrdenNTC
                 txtHx.Focus()
                 Paso = 4
             Case 4
-                If txtHx.Text = "" Then
+                If Not IsNumeric(txtHx.Text) Then
                     MsgBox("Anota el valor de Cortante de entrepiso en X, Hx")
                     Exit Sub
                 End If
@@ -62,25 +62,25 @@ Partial Public Class SegundoOrdenNTC
                 ' Fields are checked in order, and each one is converted and shown before the next
                 ' check. An empty later field therefore leaves the earlier ones converted while
                 ' Paso stays at 4.
-                If txtPltx.Text = "" Then
+                If Not IsNumeric(txtPltx.Text) Then
                     MsgBox("Anota el valor de la Carga axial por desplazamiento horizontal en X, Pltx")
                     Exit Sub
                 End If
                 Pltxx = txtPltx.Text
                 txtPltxInt.Text = Format(Pltxx * 9.806, "##,##0")
-                If txtMntx.Text = "" Then
+                If Not IsNumeric(txtMntx.Text) Then
                     MsgBox("Anota el valor del Momemnto por carga vertical en X, Mntx")
                     Exit Sub
                 End If
                 Mntx = txtMntx.Text
                 txtMntxInt.Text = Format(Mntx * 9.806, "##,##0")
-                If txtMltx.Text = "" Then
+                If Not IsNumeric(txtMltx.Text) Then
                     MsgBox("Anota el valor del Momemnto por carga horizontal en X, Mltx")
                     Exit Sub
                 End If
                 Mltx = txtMltx.Text
                 txtMltxInt.Text = Format(Mltx * 9.806, "##,##0")
-                If txtDeltaX.Text = "" Then
+                If Not IsNumeric(txtDeltaX.Text) Then
                     MsgBox("Anota el valor del Desplazamiento de entrepiso en X, Deltax")
                     Exit Sub
                 End If
@@ -94,32 +94,32 @@ Partial Public Class SegundoOrdenNTC
                 txtHy.Focus()
                 Paso = 5
             Case 5
-                If txtHy.Text = "" Then
+                If Not IsNumeric(txtHy.Text) Then
                     MsgBox("Anota el valor de Cortante de entrepiso en Y, Hy")
                     txtHy.Focus()
                     Exit Sub
                 End If
                 Hy = txtHy.Text
                 txtHyInt.Text = Format(Hy * 9.806, "##,##0")
-                If txtPlty.Text = "" Then
+                If Not IsNumeric(txtPlty.Text) Then
                     MsgBox("Anota el valor de la Carga axial por desplazamiento horizontal en Y, Plty")
                     Exit Sub
                 End If
                 Pltyy = txtPlty.Text
                 txtPltyInt.Text = Format(Pltyy * 9.806, "##,##0")
-                If txtMntY.Text = "" Then
+                If Not IsNumeric(txtMntY.Text) Then
                     MsgBox("Anota el valor del Momemnto por carga vertical en Y, Mnty")
                     Exit Sub
                 End If
                 Mnty = txtMntY.Text
                 txtMntYInt.Text = Format(Mnty * 9.806, "##,##0")
-                If txtMltY.Text = "" Then
+                If Not IsNumeric(txtMltY.Text) Then
                     MsgBox("Anota el valor del Momemnto por carga horizontal en Y, Mlty")
                     Exit Sub
                 End If
                 Mlty = txtMltY.Text
                 txtMltYInt.Text = Format(Mlty * 9.806, "##,##0")
-                If txtDeltaY.Text = "" Then
+                If Not IsNumeric(txtDeltaY.Text) Then
                     MsgBox("Anota el valor del Desplazamiento de entrepiso en Y, Deltay")
                     Exit Sub
                 End If

@@ -109,12 +109,19 @@ Public Class FlexoCompresionTests
     End Sub
 
     <Fact>
-    Sub LaAlturaVaciaDelEntrepisoSeRechaza()
+    Sub LaAlturaVaciaYUnaCargaQueNoEsNumeroSeRechazan()
         Dim forma = Seccion(Datos("AISC", "", "Primer"))
         forma.btnCalculaSegundoOrden.PerformClick()
         Dim amplifica = Abierta(Of SegundoOrden)()
         Assert.Equal({"Anota la longitud del entrepiso, L"}, Mensajes(Sub() amplifica.btnAdelante.PerformClick()))
         Assert.False(amplifica.txtPstory.Visible)
+        Seccion(Datos("RCDF", "", "Primer")).btnCalculaSegundoOrden.PerformClick()
+        Dim ntc = Abierta(Of SegundoOrdenNTC)()
+        ntc.txtL.Text = "400"
+        ntc.btnAdelante.PerformClick()
+        ntc.txtPstory.Text = "600 t"
+        Assert.Equal({"Anota la carga vertical total del entrepiso, Pstory"}, Mensajes(Sub() ntc.btnAdelante.PerformClick()))
+        Assert.False(ntc.txtPcv.Visible)
     End Sub
 
     <Fact>
