@@ -44,7 +44,7 @@ Partial Public Class frmDatosIRFlexion
 
         lblEscogePerfil.Text = "Escoge la Especificación con la que quieres trabajar"
         ' Puts keyboard focus on the RCDF button once loading finishes.
-        btnRCDF.Focus()
+        Me.ActiveControl = btnRCDF
 
     End Sub
 
