@@ -413,26 +413,26 @@ Partial Public Class frmDatosIRFlexion
         lblLetreroCb.Visible = False
 
         If CalculaCb Then
-            ' Each moment must be entered, with zero typed explicitly, before Cb is computed. Only
-            ' empty text is checked before conversion.
-            If txtMmax.Text = "" Then
+            ' Each moment must be entered, with zero typed explicitly, before Cb is computed. Each
+            ' text is checked to be numeric before conversion.
+            If Not IsNumeric(txtMmax.Text) Then
                 MsgBox("Anota primero el valor de Mmax en Ton-m")
                 Exit Sub
             End If
             Max = CDbl(txtMmax.Text)
-            If txtMa.Text = "" Then
+            If Not IsNumeric(txtMa.Text) Then
                 MsgBox("Anota el valor de MA en Ton-m, si el valor es cero, anota a el cero")
                 txtMa.Focus()
                 Exit Sub
             End If
             Ma = CDbl(txtMa.Text)
-            If txtMb.Text = "" Then
+            If Not IsNumeric(txtMb.Text) Then
                 MsgBox("Anota el valor de MB en Ton-m, si el valor es cero, anota a el cero")
                 txtMb.Focus()
                 Exit Sub
             End If
             Mb = CDbl(txtMb.Text)
-            If txtMc.Text = "" Then
+            If Not IsNumeric(txtMc.Text) Then
                 MsgBox("Anota el valor de MC en Ton-m, si el valor es cero, anota a el cero")
                 txtMc.Focus()
                 Exit Sub
@@ -440,20 +440,20 @@ Partial Public Class frmDatosIRFlexion
             Mc = CDbl(txtMc.Text)
             ' Lbb is read only on the computed-Cb path. Entering Cb directly leaves Lbb unchanged
             ' here.
-            If txtLb.Text = "" Then
+            If Not IsNumeric(txtLb.Text) Then
                 MsgBox("Anota el valor de Lb en cm, si el valor es cero, anota a el cero")
                 txtLb.Focus()
                 Exit Sub
             End If
             Lbb = CDbl(txtLb.Text)
-            ' Cb = 12.5·Mmax / (2.5·Mmax + 3·MA + 4·MB + 3·MC). Units cancel, so Ton-m inputs give
+            ' Cb = 12.5·|Mmax| / (2.5·|Mmax| + 3·|MA| + 4·|MB| + 3·|MC|). Units cancel, so Ton-m inputs give
             ' a plain factor. With all four moments equal the result is 12.5/12.5 = 1.00. If all
             ' four are zero, the Double division gives NaN instead of raising an error.
-            Cbb = (12.5 * Max) / (2.5 * Max + 3 * Ma + 4 * Mb + 3 * Mc)
+            Cbb = (12.5 * Math.Abs(Max)) / (2.5 * Math.Abs(Max) + 3 * Math.Abs(Ma) + 4 * Math.Abs(Mb) + 3 * Math.Abs(Mc))
             txtCb.Text = Format(Cbb, "##,##0.00")
         End If
 
-        If txtCb.Text = "" Then
+        If Not IsNumeric(txtCb.Text) Then
             MsgBox("Anota el valor de Cb")
             txtCb.Focus()
             Exit Sub
