@@ -9,12 +9,11 @@ Partial Public Class frmDatosIRFlexion
     ''' before working on Cb.
     ''' </summary>
     Private Sub btnLb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLb.Click
-        If txtLb.Text = "" Then
+        If Not IsNumeric(txtLb.Text) Then
             MsgBox("Anota el valor de Lb en cm y vuelve a apretar el botón Lb")
             txtLb.Focus()
         Else
-            ' Only emptiness is checked, and with Option Strict Off the text goes into Lbb through
-            ' an implicit conversion.
+            ' With Option Strict Off the text goes into Lbb through an implicit conversion.
             Lbb = txtLb.Text
             lblCb.Visible = True
             lblLetreroCb.Visible = True
@@ -42,6 +41,7 @@ Partial Public Class frmDatosIRFlexion
             Else
                 MsgBox("Anota un número")
                 txtCb.Text = Nothing
+                e.Handled = True
                 Exit Sub
             End If
         End If
@@ -57,6 +57,7 @@ Partial Public Class frmDatosIRFlexion
             Else
                 MsgBox("Anota un número")
                 txtLb.Text = Nothing
+                e.Handled = True
                 Exit Sub
             End If
         End If
@@ -72,6 +73,7 @@ Partial Public Class frmDatosIRFlexion
             Else
                 MsgBox("Anota un número")
                 txtMmax.Text = Nothing
+                e.Handled = True
                 Exit Sub
             End If
         End If
@@ -87,6 +89,7 @@ Partial Public Class frmDatosIRFlexion
             Else
                 MsgBox("Anota un número")
                 txtMa.Text = Nothing
+                e.Handled = True
                 Exit Sub
             End If
         End If
@@ -102,6 +105,7 @@ Partial Public Class frmDatosIRFlexion
             Else
                 MsgBox("Anota un número")
                 txtMb.Text = Nothing
+                e.Handled = True
                 Exit Sub
             End If
         End If
@@ -117,13 +121,14 @@ Partial Public Class frmDatosIRFlexion
             Else
                 MsgBox("Anota un número")
                 txtMc.Text = Nothing
+                e.Handled = True
                 Exit Sub
             End If
         End If
     End Sub
 
     Private Sub btnMmax_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMmax.Click
-        If txtMmax.Text = "" Then
+        If Not IsNumeric(txtMmax.Text) Then
             MsgBox("Anota primero el valor de Mmax en Ton-m")
             Exit Sub
         Else
@@ -136,7 +141,7 @@ Partial Public Class frmDatosIRFlexion
     End Sub
 
     Private Sub btnMB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMB.Click
-        If txtMb.Text = "" Then
+        If Not IsNumeric(txtMb.Text) Then
             MsgBox("Anota primero el valor de MB en Ton-m")
         Else
             ' Same conversion and rounding as Mmax.
@@ -146,7 +151,7 @@ Partial Public Class frmDatosIRFlexion
 
 
     Private Sub btnMA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMA.Click
-        If txtMa.Text = "" Then
+        If Not IsNumeric(txtMa.Text) Then
             MsgBox("Anota primero el valor de MA en Ton-m")
         Else
             ' Same conversion and rounding as Mmax.
@@ -155,7 +160,7 @@ Partial Public Class frmDatosIRFlexion
     End Sub
 
     Private Sub btnMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMC.Click
-        If txtMc.Text = "" Then
+        If Not IsNumeric(txtMc.Text) Then
             MsgBox("Anota primero el valor de MC en Ton-m")
         Else
             ' Same conversion and rounding as Mmax.
