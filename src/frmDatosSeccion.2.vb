@@ -183,6 +183,7 @@ Partial Public Class frmDatosSeccion
             End If
             MsgBox("Anota un número")
             txtLx.Text = Nothing
+            e.Handled = True
         End If
     End Sub
     Private Sub txtLy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLy.KeyPress
@@ -197,6 +198,7 @@ Partial Public Class frmDatosSeccion
             End If
             MsgBox("Anota un número")
             txtLy.Text = Nothing
+            e.Handled = True
         End If
     End Sub
     Private Sub txtLz_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLz.KeyPress
@@ -211,6 +213,7 @@ Partial Public Class frmDatosSeccion
             End If
             MsgBox("Anota un número")
             txtLz.Text = Nothing
+            e.Handled = True
         End If
     End Sub
 
