@@ -2,23 +2,22 @@ Partial Public Class frmDatosSeccion
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Fields are checked in order Lx, Ly, Lz. The first empty one stops the save, but values
+    ''' Fields are checked in order Lx, Ly, Lz. The first empty or non-numeric one stops the save, but values
     ''' already converted stay stored in Lxx or Lyy.
     ''' </summary>
     Private Sub btnGuardaDatos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardaDatos.Click
         '- Aquí manejamos las direcciones de las cargas.
         '- x vertical, y en el mismo plano de lx, pero horizontal
         '- z perpendicular al plano de x o y.
-        If txtLx.Text = "" Then
+        If Not IsNumeric(txtLx.Text) Then
             MsgBox("Anota el valor de Lx")
             txtLx.Focus()
             Exit Sub
         Else
-            ' Only empty text is caught here; non-numeric text makes CDbl throw.
             Lxx = CDbl(txtLx.Text)
         End If
 
-        If txtLy.Text = "" Then
+        If Not IsNumeric(txtLy.Text) Then
             MsgBox("Anota el valor de Ly")
             txtLy.Focus()
             Exit Sub
@@ -26,7 +25,7 @@ Partial Public Class frmDatosSeccion
             Lyy = CDbl(txtLy.Text)
         End If
 
-        If txtLz.Text = "" Then
+        If Not IsNumeric(txtLz.Text) Then
             MsgBox("Anota el valor de Lz")
             txtLz.Focus()
             Exit Sub
@@ -37,7 +36,9 @@ Partial Public Class frmDatosSeccion
         '- Comenzamos la construcción de la tabla de rigidez
         '- vamos con las primeras ecuaciones.
         '########Ecuación Kxx = - Kyy = - Kzz
-        Kxx = ((Kyy = Kzz) = 1)
+        Kxx = 1
+        Kyy = -Kxx
+        Kzz = -Kxx
 
         ' Reached only after all three lengths were stored.
         gridTabla.Enabled = True
