@@ -321,7 +321,7 @@ Partial Public Class frmFlexionAISC
                                     .lblcmMLat.Visible = False
                                     .lblcmMLatInt.Visible = False
                                 Else
-                                    lblLateralMn.Visible = True
+                                    .lblLateral.Visible = True
                                     .lblLateral.Text = "Resistencia a flexión por pandeo lateral"
                                     .lblMLat.Visible = True
                                     .lbltxtMLat.Visible = True
