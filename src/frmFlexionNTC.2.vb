@@ -36,13 +36,6 @@ Partial Public Class frmFlexionNTC
                 txtMpInt.Visible = True
                 lblcmMp.Visible = True
                 lblcmMpInt.Visible = True
-                pbxMy.Visible = True
-                txtMy.Text = Format(Myyy / 100000, "##,##0.00")
-                txtMyInt.Text = Format(Myyy * 9.806 / 100000, "##,##0.00")
-                txtMy.Visible = True
-                txtMyInt.Visible = True
-                lblcmMy.Visible = True
-                lblcmMyInt.Visible = True
 
                 ' Section types 1 and 2 are described with the plastic modulus Zx and types 3 and
                 ' up with Sx. This only changes the captions; the moments shown come from the

@@ -50,6 +50,7 @@ Public Class FlexionTests
         ' Mn = 1.15·Mp(1 − 0.28·Mp/Me) = 1,037,928 ≤ Mp; Mr = 0.9 Mn = 934,135
         Dim datos = Resuelve("IR Tipo 1 y 2  Compacta", False, "600", 1, "", "10", "5", "8", "5")
         Assert.Equal("1.44", datos.txtCb.Text)
+        Assert.False(Abierta(Of frmFlexionNTC)().txtMy.Visible) ' type 2: only Mp
         Assert.Equal("9.34", datos.lbltxtMr.Text)
         Assert.Equal("91.60", datos.lbltxtMrInt.Text)
     End Sub
