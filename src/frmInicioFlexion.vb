@@ -101,7 +101,6 @@ Public Class frmInicioFlexion
                 Paso = 15
                 '--------PASO 15--------
             Case 15
-                lblFotos1.Text = "RANCHO EN VALLE DE BRAVO"
                 pbxCuadro2.Image = pbxImagen102.Image
                 Paso = 16
                 '--------PASO 16--------
