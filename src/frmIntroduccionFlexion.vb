@@ -77,7 +77,7 @@ Public Class frmIntroduccionFlexion
                 pbxImagen.Image = pbxMn1y2NTC.Image
                 Paso = 12
 
-            ' Last page: the button is hidden and Paso stays 12, so this Case cannot run again.
+            ' Last page: the button is hidden and Paso stays 12; Previous shows the button again.
             Case Is = 12
                 pbxTexto.Image = pbxMn3y4NTC.Image
                 btnSiguiente.Visible = False
@@ -97,36 +97,44 @@ Public Class frmIntroduccionFlexion
                 pbxImagen.Image = pbxTextoDuctilidad.Image
                 Paso = 2
             Case Is = 4
-                pbxTexto.Image = pbxTextoTiposSeccionPatines.Image
+                pbxImagen.Image = pbxTextoDuctilidad.Image
                 Paso = 3
 
             Case Is = 5
-                pbxImagen.Image = pbxTextoTiposAlmas.Image
+                pbxTexto.Image = pbxTextoTiposSeccionPatines.Image
                 Paso = 4
             Case Is = 6
-                pbxTexto.Image = pbxFluencia.Image
-                Paso = 5
-            Case Is = 7
                 pbxImagen.Image = pbxTextoPandeoLateral.Image
+                Paso = 14
+            Case Is = 7
+                pbxTexto.Image = pbxTextoCb.Image
                 Paso = 6
             Case Is = 8
-                pbxTexto.Image = pbxTextoLpLrAISC.Image
+                pbxImagen.Image = pbxTextoDiagramaCb.Image
                 Paso = 7
             Case Is = 9
-                pbxImagen.Image = pbxAlmaYPatinCompactoAISC.Image
+                pbxTexto.Image = pbxTextoLpLrAISC.Image
                 Paso = 8
             Case Is = 10
-                pbxTexto.Image = pbxTextoAlmaComPatinNoComp.Image
+                pbxImagen.Image = pbxAlmaYPatinCompactoAISC.Image
                 Paso = 9
             Case Is = 11
-                pbxImagen.Image = pbxLuLrNTC.Image
+                pbxTexto.Image = pbxTextoAlmaComPatinNoComp.Image
                 Paso = 10
             Case Is = 12
-                pbxTexto.Image = pbxTextoXuLu.Image
-                Paso = 11
+                If Not btnSiguiente.Visible Then
+                    pbxTexto.Image = pbxTextoXuLu.Image
+                    btnSiguiente.Visible = True
+                Else
+                    pbxImagen.Image = pbxLuLrNTC.Image
+                    Paso = 11
+                End If
             Case Is = 13
-                pbxImagen.Image = pbxMn1y2NTC.Image
-                Paso = 12
+                pbxImagen.Image = pbxTextoTiposAlmas.Image
+                Paso = 5
+            Case Is = 14
+                pbxTexto.Image = pbxFluencia.Image
+                Paso = 13
         End Select
     End Sub
 
