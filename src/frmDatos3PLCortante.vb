@@ -621,6 +621,7 @@ Public Class frmDatos3PLCortante
 
                 MsgBox("Anota un número")
                 txta.Text = Nothing
+                e.Handled = True
             End If
 
             Exit Sub
@@ -643,6 +644,7 @@ Public Class frmDatos3PLCortante
 
                 MsgBox("Anota un número")
                 txtta.Text = Nothing
+                e.Handled = True
             End If
 
             Exit Sub
@@ -666,6 +668,7 @@ Public Class frmDatos3PLCortante
 
                 MsgBox("Anota un número")
                 txtb.Text = Nothing
+                e.Handled = True
             End If
 
             Exit Sub
@@ -688,6 +691,7 @@ Public Class frmDatos3PLCortante
 
                 MsgBox("Anota un número")
                 txttp.Text = Nothing
+                e.Handled = True
             End If
 
             Exit Sub
@@ -711,6 +715,7 @@ Public Class frmDatos3PLCortante
 
                 MsgBox("Anota un número")
                 txtd.Text = Nothing
+                e.Handled = True
             End If
 
             Exit Sub

@@ -456,6 +456,7 @@ Partial Public Class frmDatosIRFlexoCompresion
             End If
             MsgBox("Anota un número")
             txtL.Text = ""
+            e.Handled = True
         End If
 
     End Sub
@@ -472,6 +473,7 @@ Partial Public Class frmDatosIRFlexoCompresion
             End If
             MsgBox("Anota un número")
             txtMrx.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -487,6 +489,7 @@ Partial Public Class frmDatosIRFlexoCompresion
             End If
             MsgBox("Anota un número")
             txtPr.Text = ""
+            e.Handled = True
         End If
     End Sub
 
@@ -502,6 +505,7 @@ Partial Public Class frmDatosIRFlexoCompresion
             End If
             MsgBox("Anota un número")
             txtMry.Text = ""
+            e.Handled = True
         End If
     End Sub
 
