@@ -22,6 +22,6 @@ Partial Public Class SegundoOrden
         lblL.Visible = True
         txtL.Visible = True
         lblcmL.Visible = True
-        txtL.Focus()
+        txtL.Select()
     End Sub
 End Class

@@ -513,7 +513,7 @@ Public Class frmDatos3PLCortante
     ''' </summary>
     Private Sub frmDatosSeccion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        txtb.Focus()
+        txtb.Select()
         CalculaCb = False
 
         att = 0
