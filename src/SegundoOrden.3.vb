@@ -28,12 +28,12 @@ Partial Public Class SegundoOrden
                     Paso = 2
                 End If
             Case 2
-                If txtPstory.Text = "" Then
+                If Not IsNumeric(txtPstory.Text) Then
                     MsgBox("Anota la carga vertical total del entrepiso, Pstory")
                     Exit Sub
                 Else
-                    ' CDbl parses with the current culture and raises an exception for text it
-                    ' can't read, such as "1..2", which the key filter lets through.
+                    ' CDbl parses with the current culture. Text it can't read, such as "1..2",
+                    ' which the key filter lets through, is refused above, as in the later steps.
                     PentreP = CDbl(txtPstory.Text)
                     ' 9.806 is standard gravity. Each value is shown a second time scaled by it,
                     ' and "##,##0" rounds to a whole number with separators, e.g. 1,000 becomes
@@ -49,7 +49,7 @@ Partial Public Class SegundoOrden
                     Paso = 3
                 End If
             Case 3
-                If txtPnt.Text = "" Then
+                If Not IsNumeric(txtPnt.Text) Then
                     MsgBox("Anota la carga vertical total de la columna, Pti")
                     Exit Sub
                 Else
@@ -63,31 +63,31 @@ Partial Public Class SegundoOrden
                 ' All five X inputs are checked in order and the click stops at the first empty
                 ' one. Values parsed before it are already stored and shown. The next click parses
                 ' all of them again from the start.
-                If txtHx.Text = "" Then
+                If Not IsNumeric(txtHx.Text) Then
                     MsgBox("Anota el valor de Cortante de entrepiso en X, Hx")
                     Exit Sub
                 Else
                     Hx = CDbl(txtHx.Text)
                     txtHxInt.Text = Format(Hx * 9.806, "##,##0")
-                    If txtPltx.Text = "" Then
+                    If Not IsNumeric(txtPltx.Text) Then
                         MsgBox("Anota el valor de la Carga axial por desplazamiento horizontal en X, Pltx")
                         Exit Sub
                     Else
                         Pltxx = CDbl(txtPltx.Text)
                         txtPltxInt.Text = Format(Pltxx * 9.806, "##,##0")
-                        If txtMntx.Text = "" Then
+                        If Not IsNumeric(txtMntx.Text) Then
                             MsgBox("Anota el valor del Momemnto por carga vertical en X, Mntx")
                             Exit Sub
                         Else
                             Mntx = CDbl(txtMntx.Text)
                             txtMntxInt.Text = Format(Mntx * 9.806, "##,##0")
-                            If txtMltx.Text = "" Then
+                            If Not IsNumeric(txtMltx.Text) Then
                                 MsgBox("Anota el valor del Momemnto por carga horizontal en X, Mltx")
                                 Exit Sub
                             Else
                                 Mltx = CDbl(txtMltx.Text)
                                 txtMltxInt.Text = Format(Mltx * 9.806, "##,##0")
-                                If txtDeltaX.Text = "" Then
+                                If Not IsNumeric(txtDeltaX.Text) Then
                                     MsgBox("Anota el valor del Desplazamiento de entrepiso en X, Deltax")
                                     Exit Sub
                                 Else
@@ -110,32 +110,32 @@ Partial Public Class SegundoOrden
                     End If
                 End If
             Case 6
-                If txtHy.Text = "" Then
+                If Not IsNumeric(txtHy.Text) Then
                     MsgBox("Anota el valor de Cortante de entrepiso en Y, Hy")
                     txtHy.Focus()
                     Exit Sub
                 Else
                     Hy = CDbl(txtHy.Text)
                     txtHyInt.Text = Format(Hy * 9.806, "##,##0")
-                    If txtPlty.Text = "" Then
+                    If Not IsNumeric(txtPlty.Text) Then
                         MsgBox("Anota el valor de la Carga axial por desplazamiento horizontal en Y, Plty")
                         Exit Sub
                     Else
                         Pltyy = CDbl(txtPlty.Text)
                         txtPltyInt.Text = Format(Pltyy * 9.806, "##,##0")
-                        If txtMntY.Text = "" Then
+                        If Not IsNumeric(txtMntY.Text) Then
                             MsgBox("Anota el valor del Momemnto por carga vertical en Y, Mnty")
                             Exit Sub
                         Else
                             Mnty = CDbl(txtMntY.Text)
                             txtMntYInt.Text = Format(Mnty * 9.806, "##,##0")
-                            If txtMltY.Text = "" Then
+                            If Not IsNumeric(txtMltY.Text) Then
                                 MsgBox("Anota el valor del Momemnto por carga horizontal en Y, Mlty")
                                 Exit Sub
                             Else
                                 Mlty = CDbl(txtMltY.Text)
                                 txtMltYInt.Text = Format(Mlty * 9.806, "##,##0")
-                                If txtDeltaY.Text = "" Then
+                                If Not IsNumeric(txtDeltaY.Text) Then
                                     MsgBox("Anota el valor del Desplazamiento de entrepiso en Y, Deltay")
                                     Exit Sub
                                 Else
