@@ -333,8 +333,8 @@ Public Class frmDatos3PLCortante
 
         Propiedades = New PropiedadesIR
 
-        ' Only an empty box is caught here. What can be typed is limited by the KeyPress handlers.
-        If txtb.Text = "" Then
+        ' An empty box, or text that is not a number, is caught here. What can be typed is limited by the KeyPress handlers.
+        If Not IsNumeric(txtb.Text) Then
             MsgBox("Anota el valor de bp en cm")
             txtb.Focus()
             Exit Sub
@@ -342,7 +342,7 @@ Public Class frmDatos3PLCortante
             Perfil.b = CDbl(txtb.Text)
         End If
 
-        If txttp.Text = "" Then
+        If Not IsNumeric(txttp.Text) Then
             MsgBox("Anota el valor de tp en cm")
             txttp.Focus()
             Exit Sub
@@ -350,7 +350,7 @@ Public Class frmDatos3PLCortante
             Perfil.tp = CDbl(txttp.Text)
         End If
 
-        If txtd.Text = "" Then
+        If Not IsNumeric(txtd.Text) Then
             MsgBox("Anota el valor de d en cm")
             txtd.Focus()
             Exit Sub
@@ -358,7 +358,7 @@ Public Class frmDatos3PLCortante
             Perfil.d = CDbl(txtd.Text)
         End If
 
-        If txtta.Text = "" Then
+        If Not IsNumeric(txtta.Text) Then
             MsgBox("Anota el valor de ta en cm")
             txtta.Focus()
             Exit Sub
@@ -521,11 +521,11 @@ Public Class frmDatos3PLCortante
     End Sub
 
     ''' <summary>
-    ''' With stiffeners, the dimension inputs appear only after "a" is saved here. Empty text is
-    ''' rejected and att keeps its last value.
+    ''' With stiffeners, the dimension inputs appear only after "a" is saved here. Text that is not
+    ''' a number is rejected and att keeps its last value.
     ''' </summary>
     Private Sub btnGuardaa_Click(sender As Object, e As EventArgs) Handles btnGuardaa.Click
-        If txta.Text = "" Then
+        If Not IsNumeric(txta.Text) Then
             MsgBox("Anota el valor de a en cm y aprieta el botón Guarda a")
             txta.Focus()
             Exit Sub

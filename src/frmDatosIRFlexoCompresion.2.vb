@@ -366,8 +366,8 @@ Partial Public Class frmDatosIRFlexoCompresion
 
     Private Sub btnGuardaCargas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardaCargas.Click
 
-        ' Only an empty box is rejected here; the text is otherwise converted with CDbl as typed.
-        If txtL.Text = "" Then
+        ' An empty box, or text that is not a number, is rejected here; the text is otherwise converted with CDbl as typed.
+        If Not IsNumeric(txtL.Text) Then
             MsgBox("Anota el valor de la longitud")
             txtL.Focus()
             Exit Sub
@@ -386,9 +386,9 @@ Partial Public Class frmDatosIRFlexoCompresion
 
         If Analisis = "Segundo" Then
 
-            ' Each load is checked in turn, and the first empty box stops the save before the
+            ' Each load is checked in turn, and the first empty or non-numeric box stops the save before the
             ' table is enabled.
-            If txtPr.Text = "" Then
+            If Not IsNumeric(txtPr.Text) Then
                 MsgBox("Anota el valor de Pr en Ton")
                 txtPr.Focus()
                 Exit Sub
@@ -400,7 +400,7 @@ Partial Public Class frmDatosIRFlexoCompresion
 
             End If
 
-            If txtMrx.Text = "" Then
+            If Not IsNumeric(txtMrx.Text) Then
                 MsgBox("Anota el valor de Mrx en Ton-m")
                 txtMrx.Focus()
                 Exit Sub
@@ -410,7 +410,7 @@ Partial Public Class frmDatosIRFlexoCompresion
 
             End If
 
-            If txtMry.Text = "" Then
+            If Not IsNumeric(txtMry.Text) Then
                 MsgBox("Anota el valor de Mry en Ton-m")
                 txtMry.Focus()
                 Exit Sub

@@ -154,7 +154,7 @@ Partial Public Class frmDatosIRTension
     End Sub
 
     ''' <summary>
-    ''' Only empty boxes are rejected. Text that is not a number fails when it is converted to the
+    ''' Empty boxes and text that is not a number are rejected before the text is converted to the
     ''' variable. The same text boxes mean different things for bolts and for welds.
     ''' </summary>
     Private Sub btnGuardaDatos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardaDatos.Click
@@ -162,7 +162,7 @@ Partial Public Class frmDatosIRTension
             Case "Alma"
                 Select Case Conector
                     Case "Tornillo"
-                        If txtDt.Text = "" Then
+                        If Not IsNumeric(txtDt.Text) Then
                             MsgBox("Anota el diámetro del tornillo")
                             txtDt.Focus()
                             Exit Sub
@@ -171,25 +171,25 @@ Partial Public Class frmDatosIRTension
                         ' In VB, / is floating-point division, so 2 / 10 is 0.2 and not 0. A 1.9
                         ' bolt gives a 2.1 hole.
                         Dhh = Dtt + 2 / 10
-                        If txtg1.Text = "" Then
+                        If Not IsNumeric(txtg1.Text) Then
                             MsgBox("Anota el gramil g1")
                             txtg1.Focus()
                             Exit Sub
                         End If
                         g11 = txtg1.Text
-                        If txtna.Text = "" Then
+                        If Not IsNumeric(txtna.Text) Then
                             MsgBox("Anota el número de tornillos en la linea de falla vertical")
                             txtna.Focus()
                             Exit Sub
                         End If
                         naa = txtna.Text 'Número de tornillos
-                        If txtnh.Text = "" Then
+                        If Not IsNumeric(txtnh.Text) Then
                             MsgBox("Anota el número de lineas de falla verticales")
                             txtnh.Focus()
                             Exit Sub
                         End If
                         nhh = txtnh.Text 'Número de lineas de falla
-                        If txtL.Text = "" Then
+                        If Not IsNumeric(txtL.Text) Then
                             MsgBox("Anota la longitud entre tornillas extremos")
                             txtL.Focus()
                             Exit Sub
@@ -198,19 +198,19 @@ Partial Public Class frmDatosIRTension
                     ' For welds, txtDt holds the plate thickness and txtg1 holds the plate width.
                     ' Dtt, g11, naa and nhh are not touched here.
                     Case "Soldadura"
-                        If txtDt.Text = "" Then
+                        If Not IsNumeric(txtDt.Text) Then
                             MsgBox("Anota el espesor de la placa")
                             txtDt.Focus()
                             Exit Sub
                         End If
                         ee = txtDt.Text ' espesor de la placa
-                        If txtg1.Text = "" Then
+                        If Not IsNumeric(txtg1.Text) Then
                             MsgBox("Anota el ancho de la placa")
                             txtg1.Focus()
                             Exit Sub
                         End If
                         ww = txtg1.Text 'ancho de la placa
-                        If txtL.Text = "" Then
+                        If Not IsNumeric(txtL.Text) Then
                             MsgBox("Anota la longitud de la soldadura")
                             txtL.Focus()
                             Exit Sub
@@ -220,20 +220,20 @@ Partial Public Class frmDatosIRTension
             Case "Patin"
                 ' The bolt diameter is required for flange joints whatever Conector holds. Only
                 ' the message for the length changes with the connector.
-                If txtDt.Text = "" Then
+                If Not IsNumeric(txtDt.Text) Then
                     MsgBox("Anota el diámetro del tornillo")
                     txtDt.Focus()
                     Exit Sub
                 End If
                 Dtt = txtDt.Text
                 Dhh = Dtt + 2 / 10
-                If txtnh.Text = "" Then
+                If Not IsNumeric(txtnh.Text) Then
                     MsgBox("Anota el número de lineas de falla verticales")
                     txtnh.Focus()
                     Exit Sub
                 End If
                 nhh = txtnh.Text 'Número de lineas de falla
-                If txtL.Text = "" Then
+                If Not IsNumeric(txtL.Text) Then
                     If Conector = "Tornillo" Then
                         MsgBox("Anota la longitud entre tornillas extremos")
                         txtL.Focus()
@@ -248,14 +248,14 @@ Partial Public Class frmDatosIRTension
                 L11 = txtL.Text
 
             Case "Todo"
-                If txtDt.Text = "" Then
+                If Not IsNumeric(txtDt.Text) Then
                     MsgBox("Anota el diámetro del tornillo")
                     txtDt.Focus()
                     Exit Sub
                 End If
                 Dtt = txtDt.Text
                 Dhh = Dtt + 2 / 10
-                If txtna.Text = "" Then
+                If Not IsNumeric(txtna.Text) Then
                     MsgBox("Anota el número de tornillos en la linea de falla vertical")
                     txtna.Focus()
                     Exit Sub

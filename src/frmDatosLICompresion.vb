@@ -46,7 +46,7 @@ Partial Public Class frmDatosLICompresion
     End Sub
 
     Private Sub btnGuardaDatos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuardaDatos.Click
-        If txtLx.Text = "" Then
+        If Not IsNumeric(txtLx.Text) Then
             MsgBox("Anota el valor de la longitud")
             txtLx.Focus()
             Exit Sub
@@ -61,21 +61,21 @@ Partial Public Class frmDatosLICompresion
                 Alma = "Cajon"
             End If
         Else
-            If txtLz.Text = "" Then
+            If Not IsNumeric(txtLz.Text) Then
                 MsgBox("Anota el valor de Lz")
                 txtLz.Focus()
                 Exit Sub
             Else
                 Lzz = CDbl(txtLz.Text)
             End If
-            If txtKx.Text = "" Then
+            If Not IsNumeric(txtKx.Text) Then
                 MsgBox("Anota el valor de Kx")
                 txtKx.Focus()
                 Exit Sub
             Else
                 Kxx = CDbl(txtKx.Text)
             End If
-            If txtKz.Text = "" Then
+            If Not IsNumeric(txtKz.Text) Then
                 MsgBox("Anota el valor de Kz")
                 txtKz.Focus()
                 Exit Sub
