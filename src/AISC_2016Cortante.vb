@@ -86,13 +86,13 @@ Public Class AISC_2016Cortante
                     VrTension = 0.9 * VnTension
                 End If
             Case "IR", "IS"
-                ' Both branches give the same Vn; only the resistance factor differs, 1.0 for the
-                ' stockier web and 0.9 otherwise.
+                ' The stockier web takes Cv1 = 1 and a resistance factor of 1.0; a slenderer one
+                ' takes Cv1 for kv = 5.34, as the unstiffened 3PL web does, and 0.9.
                 If LamA <= 2.24 * (E / Fy) ^ 0.5 Then
                     VnSinAtiesador = 0.6 * Fy * Aw
                     VrSinAtiesador = VnSinAtiesador
                 Else
-                    VnSinAtiesador = 0.6 * Fy * Aw
+                    VnSinAtiesador = 0.6 * Fy * Aw * Math.Min(1, (1.1 * (5.34 * E / Fy) ^ 0.5) / LamA)
                     VrSinAtiesador = 0.9 * VnSinAtiesador      'solo se usa cuando no hay atiesadores
                 End If
                 ' Rolled shapes have no stiffened case, so the stiffened resistance mirrors the
