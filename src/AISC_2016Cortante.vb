@@ -71,10 +71,10 @@ Public Class AISC_2016Cortante
                     Else
                         ' Tension field only for a web with stiffeners.
                         Tension = Atiesador       'Variable booleana usada para inferir si se va a factorizar el resultado final 'Cv2 depende de kv que depende de si tiene atiesador
-                        If LamA <= 1.37 * (2.04E+06 * kv / Fy) ^ 0.5 Then
+                        If LamA <= 1.37 * (E * kv / Fy) ^ 0.5 Then
                             Cv2 = 1.1 * (kv * E / Fy) ^ 0.5 / LamA
                         Else
-                            Cv2 = (2040000 * 1.51 * kv) / (Fy * LamA ^ 2)
+                            Cv2 = (E * 1.51 * kv) / (Fy * LamA ^ 2)
                         End If         'kv depende de sin tiene atiesador
                     End If
                     ' When both ratios are small the denominator leaves out the at/h term.

@@ -162,13 +162,13 @@ Public Class NTC_Compresion
 
         Select Case Forma
             Case "IR"
-                If LamP > 0.56 * Math.Sqrt(2040000 / Fy) Then
+                If LamP > 0.56 * Math.Sqrt(E / Fy) Then
                     TipoSec = 4 'Muy esbelto 1
                 Else
                     TipoSec = 3 'No compacta*      1
                 End If
 
-                If LamA > 1.47 * Math.Sqrt(2040000 / Fy) Then
+                If LamA > 1.47 * Math.Sqrt(E / Fy) Then
                     TipoSec = 4 'Muy esbelto 1
                 End If
 
@@ -182,13 +182,13 @@ Public Class NTC_Compresion
                     kc = 0.76
                 End If
                 '3PL
-                If LamP > 0.64 * Math.Sqrt(kc * 2040000 / Fy) Then
+                If LamP > 0.64 * Math.Sqrt(kc * E / Fy) Then
                     TipoSec = 4 'Muy esbelto 1
                 Else
                     TipoSec = 3 'No compacta*      1
                 End If
 
-                If LamA > 1.47 * Math.Sqrt(2040000 / Fy) Then
+                If LamA > 1.47 * Math.Sqrt(E / Fy) Then
                     TipoSec = 4 'Muy esbelto 1
                 Else
                     TipoSec = 3 'No compacta
@@ -210,7 +210,7 @@ Public Class NTC_Compresion
                     '******************************************************************************************************
                     'Elementos atiesados comprimidos tabla 93.2-
                     'Patín
-                    lamdaPatin = 1.6 * LamP * Math.Sqrt(Fn / 2040000) 'Esfeltez tabla 93.2
+                    lamdaPatin = 1.6 * LamP * Math.Sqrt(Fn / E) 'Esfeltez tabla 93.2
                     If lamdaPatin <= 0.673 Then
                         be = bfs
                     Else
@@ -220,7 +220,7 @@ Public Class NTC_Compresion
 
                     End If
                     'Alma
-                    lamdaAlma = 0.53 * LamA * Math.Sqrt(Fn / 2040000)
+                    lamdaAlma = 0.53 * LamA * Math.Sqrt(Fn / E)
                     If lamdaAlma <= 0.673 Then
                         de = h
                     Else
@@ -234,7 +234,7 @@ Public Class NTC_Compresion
 
                 Case "LI"
                     'Elementos atiesados comprimidos tabla 93.2-
-                    lamdaPatin = 1.6 * LamP * Math.Sqrt(Fn / 2040000) 'Esfeltez tabla 93.2
+                    lamdaPatin = 1.6 * LamP * Math.Sqrt(Fn / E) 'Esfeltez tabla 93.2
                     If lamdaPatin <= 0.673 Then
                         be = bfs
                     Else

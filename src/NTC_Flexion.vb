@@ -284,7 +284,7 @@ Public Class NTC_Flexion
                 If TipoSec = 3 Then
                     ' The factor (3.57*LamP*sqrt(Fy/E) - 4) scales the drop from Mp toward Fy*Sx,
                     ' and the result is capped at Mrp.
-                    MrLoc = phi_b * (Mp - (Mp - Fy * Sx) * ((3.57 * LamP * Math.Sqrt(Fy / 2040000.0)) - 4))
+                    MrLoc = phi_b * (Mp - (Mp - Fy * Sx) * ((3.57 * LamP * Math.Sqrt(Fy / E)) - 4))
                     If MrLoc > Mrp Then
                         MrLoc = Mrp
                     End If
@@ -293,7 +293,7 @@ Public Class NTC_Flexion
                     ha = 1.92 * tp * Math.Sqrt(E / Fy) * (1 - (0.38 / LamP * Math.Sqrt(E / Fy)))
                     If ha >= b Then
                         ha = b
-                        MrLoc = phi_b * (Mp - (Mp - Fy * Sx) * ((3.57 * LamP * Math.Sqrt(Fy / 2040000.0)) - 4))
+                        MrLoc = phi_b * (Mp - (Mp - Fy * Sx) * ((3.57 * LamP * Math.Sqrt(Fy / E)) - 4))
                         If MrLoc > Mrp Then
                             MrLoc = Mrp
                         End If
