@@ -1,6 +1,6 @@
 Public Class TeoriaCortanteAISC2016
 
-    Private Sub frmIntroduccionCortante_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub TeoriaCortanteAISC2016_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Paso = 1
         btnSiguiente.Visible = True
 

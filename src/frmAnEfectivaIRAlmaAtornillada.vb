@@ -6,7 +6,7 @@
 Public Class frmAnEfectivaIRAlmaAtornillada
 
     Private Property MessageBox As String
-    Private Sub frmAnEfectivaIRPatin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAnEfectivaIRAlmaAtornillada_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Paso lives in the shared module, so opening the form must reset it here. Otherwise the
         ' first click would resume from wherever a previous run stopped.
         ModuloGuiaEstudiantil.Paso = 1    'Servira para determinar lo que se va a visualizar en la ventana

@@ -511,7 +511,7 @@ Public Class frmDatos3PLCortante
     ''' <summary>
     ''' att starts at 0, so ahh stays 0 unless a value of "a" is saved.
     ''' </summary>
-    Private Sub frmDatosSeccion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmDatos3PLCortante_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         txtb.Select()
         CalculaCb = False

@@ -5,7 +5,7 @@ Partial Public Class frmDatosIRFlexion
     ''' Runs once when the form loads; the Handles clause wires it to MyBase.Load, so the method
     ''' name does not need to match the form name.
     ''' </summary>
-    Private Sub frmDatosSeccion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDatosIRFlexion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Fill the IR section table first so the grid bound through IRBindingSource has rows
         ' before the student picks a code.

@@ -8,7 +8,7 @@ Partial Public Class frmDatosIRFlexoCompresion
     ''' The section table loads first, on every load, before the example branch, so both examples
     ''' and any unmatched Analisis value get the same section data.
     ''' </summary>
-    Private Sub frmDatosSeccion_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDatosIRFlexoCompresion_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.IRTableAdapter.Fill(Me.IRDataSet5.IR)
 

@@ -146,7 +146,7 @@ Partial Public Class frmDatosIRTension
         btnResistenciaTension.Visible = True
 
     End Sub
-    Private Sub frmDatosSeccion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDatosIRTension_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.IRTableAdapter.Fill(Me.IRDataSet1.IR)
 
         pbxEjemplo.Visible = True

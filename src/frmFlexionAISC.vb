@@ -6,7 +6,7 @@ Partial Public Class frmFlexionAISC
     ''' LamdaP3, LamdaA2 and LamdaA3. These are read here on load, so they must be set before the
     ''' form is shown.
     ''' </summary>
-    Private Sub fmrFlexionAISC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFlexionAISC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Paso is reset to 1 on every load, so reopening the form starts again at the first step.
         Paso = 1
 

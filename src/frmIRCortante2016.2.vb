@@ -6,7 +6,7 @@ Partial Public Class frmIRCortante2016
     ''' Runs once when the form loads; Handles MyBase.Load wires it up regardless of the method
     ''' name. It fills the web-area and yield-stress boxes before the student takes the first step.
     ''' </summary>
-    Private Sub frmCompactaIRFlexion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmIRCortante2016_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblha.Visible = True
         txtha.Visible = True
         ' Perfil.LamA is read only here, so a later change to it is not shown until the form loads

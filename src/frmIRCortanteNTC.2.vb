@@ -4,7 +4,7 @@ Partial Public Class frmIRCortanteNTC
     '================================================================
     ' Condiciones iniciales del formulario.
     '----------------------------------------------------------------
-    Private Sub frmCompactaIRFlexion_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmIRCortanteNTC_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This runs on this form's Load event through Handles MyBase.Load, so the method's name
         ' plays no part in when it fires.
         lblha.Visible = True

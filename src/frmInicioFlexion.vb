@@ -132,7 +132,7 @@ Public Class frmInicioFlexion
     ''' Every load restarts at step 1 with the introductory caption and no credit shown, whatever
     ''' Paso held before.
     ''' </summary>
-    Private Sub frm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInicioFlexion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblFotos1.Visible = True
         lblFotos1.Text = "Los elementos que trabajan a flexión son los que soportan los techos de las construcciones y los pisos en edificios y centros comerciales; a estos elementos se les denomina vigas o trabes y se caracterizan, porque la dimensión longitudinal es varias veces mayor, que las otras dos dimensiones de su sección transversal."
         LabelCortesia1.Visible = False

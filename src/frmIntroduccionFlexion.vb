@@ -85,12 +85,12 @@ Public Class frmIntroduccionFlexion
         End Select
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmIntroduccionFlexion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Paso = 1
         btnSiguiente.Visible = True
     End Sub
 
-    Private Sub btnAnterior_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnterior.Click
+    Private Sub btnAnterior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnterior.Click
         Select Case Paso
             Case Is = 3
                 pbxTexto.Image = pbxTexto1Fallas.Image
