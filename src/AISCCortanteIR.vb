@@ -30,15 +30,7 @@ Public Class AISCCortanteIR
 
                 '****************Sin atiesadores o rigidizantes (voladizo)****************
                 kv = 5
-                ' Cv is 1 in the yield range, falls as 1/LamA in the inelastic range and as
-                ' 1/LamA^2 in the elastic range.
-                If LamA <= 1.1 * Math.Sqrt(kv * E / Fy) Then
-                    Cv = 1
-                ElseIf LamA <= 1.37 * Math.Sqrt(E * kv / Fy) Then
-                    Cv = (1.1 * Math.Sqrt(kv * E / Fy)) / LamA
-                Else
-                    Cv = 1.51 * E * kv / (Fy * LamA ^ 2)
-                End If
+                Cv = CoeficienteCv(kv, LamA, Fy)
 
                 VnSinAtiesador = 0.6 * Fy * Aw * Cv
                 VrSinAtiesador = 0.9 * VnSinAtiesador
@@ -55,13 +47,7 @@ Public Class AISCCortanteIR
                         kv = 5 + (5 / (at / h) ^ 2)
                     End If
 
-                    If LamA <= 1.1 * Math.Sqrt(kv * E / Fy) Then
-                        Cv = 1
-                    ElseIf LamA <= 1.37 * Math.Sqrt(E * kv / Fy) Then
-                        Cv = (1.1 * Math.Sqrt(kv * E / Fy)) / LamA
-                    Else
-                        Cv = 1.51 * E * kv / (Fy * LamA ^ 2)
-                    End If
+                    Cv = CoeficienteCv(kv, LamA, Fy)
 
                     VnConAtiesador = 0.6 * Fy * Aw * Cv
                     VrConAtiesador = 0.9 * VnConAtiesador
@@ -98,13 +84,7 @@ Public Class AISCCortanteIR
                     VrSinAtiesador = VnSinAtiesador
                 Else
                     kv = 5
-                    If LamA <= 1.1 * Math.Sqrt(kv * E / Fy) Then
-                        Cv = 1
-                    ElseIf LamA <= 1.37 * Math.Sqrt(E * kv / Fy) Then
-                        Cv = (1.1 * Math.Sqrt(kv * E / Fy)) / LamA
-                    Else
-                        Cv = 1.51 * E * kv / (Fy * LamA ^ 2)
-                    End If
+                    Cv = CoeficienteCv(kv, LamA, Fy)
                     VnSinAtiesador = 0.6 * Fy * Aw * Cv
                     VrSinAtiesador = 0.9 * VnSinAtiesador
                 End If
@@ -114,4 +94,18 @@ Public Class AISCCortanteIR
                 Tension = False
         End Select
     End Sub
+
+    ''' <summary>
+    ''' Web shear coefficient Cv: 1 in the yield range, falling as 1/LamA in the inelastic range
+    ''' and as 1/LamA^2 in the elastic range.
+    ''' </summary>
+    Private Function CoeficienteCv(ByVal kv As Double, ByVal LamA As Double, ByVal Fy As Double) As Double
+        If LamA <= 1.1 * Math.Sqrt(kv * E / Fy) Then
+            Return 1
+        ElseIf LamA <= 1.37 * Math.Sqrt(E * kv / Fy) Then
+            Return (1.1 * Math.Sqrt(kv * E / Fy)) / LamA
+        Else
+            Return 1.51 * E * kv / (Fy * LamA ^ 2)
+        End If
+    End Function
 End Class
