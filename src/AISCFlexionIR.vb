@@ -192,9 +192,12 @@ Public Class AISCFlexionIR
             End If
             MnFluencia = Rpg * (Fy * Sx)
             Mrp = 0.9 * MnFluencia
+            rt = b / Math.Sqrt(12 * ((ho / d) + ((aw * h ^ 2) / (6 * ho * d))))
+            Lp = 1.1 * rt * (E / Fy) ^ 0.5
+            Lr = Math.PI * rt * (E / fL) ^ 0.5
             If Lb <= Lp Then
                 MnLateral = 0
-                Mrp = 0
+                MrLat = 0
             ElseIf Lb <= Lr Then
                 ' Fcr goes from Fy at Lp to 0.7 * Fy at Lr, before Cb and the cap at Fy.
                 FcrLateral = Cb * (Fy - (0.3 * Fy * ((Lb - Lp) / (Lr - Lp))))

@@ -120,9 +120,9 @@ Public Class NTC_Flexocompresion
                 ' into a higher class.
                 If LamA <= 2.45 * Math.Sqrt(E / Fy) * (1 - 0.4 * Pu / Py) Then
                     Tipo2 = 1
-                ElseIf LamA <= 3.75 * Math.Sqrt(E / Fy) * (1 - 0.6 * Prr / Py) Then
+                ElseIf LamA <= 3.75 * Math.Sqrt(E / Fy) * (1 - 0.6 * Pu / Py) Then
                     Tipo2 = 2
-                ElseIf LamA <= 5.6 * Math.Sqrt(E / Fy) * (1 - 0.74 * Prr / Py) Then
+                ElseIf LamA <= 5.6 * Math.Sqrt(E / Fy) * (1 - 0.74 * Pu / Py) Then
                     Tipo2 = 3
                 Else
                     Tipo2 = 4
