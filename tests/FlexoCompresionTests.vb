@@ -125,9 +125,13 @@ Public Class FlexoCompresionTests
     End Sub
 
     <Fact>
-    Sub UnaCargaVaciaSeRechazaYNoAbreLaTabla()
+    Sub UnaCargaVaciaOUnDatoQueNoEsNumeroSeRechazaYNoAbreLaTabla()
         Dim forma = Datos("AISC", "")
         Assert.Equal({"Anota el valor de Pr en Ton"}, Mensajes(Sub() forma.btnGuardaCargas.PerformClick()))
+        forma.txtPr.Text = "8.0.0"
+        Assert.Equal({"Anota el valor de Pr en Ton"}, Mensajes(Sub() forma.btnGuardaCargas.PerformClick()))
+        forma.txtL.Text = "4..00"
+        Assert.Equal({"Anota el valor de la longitud"}, Mensajes(Sub() forma.btnGuardaCargas.PerformClick()))
         Assert.False(forma.gridTabla.Enabled)
     End Sub
 End Class
